@@ -1,0 +1,57 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CS_MsgWndLeftTxt As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Char3BtnTopTxt As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Char3BtnLeftTxt As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Char2BtnTopTxt As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Char2BtnLeftTxt As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CS_BtnHeightTxt As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CS_BtnWidthTxt As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Char1BtnTopTxt As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Char1BtnLeftTxt As System.Windows.Forms.NumericUpDown
+    Friend WithEvents MC1_WaitTimeTxt As System.Windows.Forms.NumericUpDown
+    Friend WithEvents MC2_WaitTimeTxt As System.Windows.Forms.NumericUpDown
+    Friend WithEvents MC3_WaitTimeTxt As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ColorDialog As System.Windows.Forms.ColorDialog
+    Friend WithEvents SR_SettingField As System.Windows.Forms.GroupBox
+    Friend WithEvents SR_PrevBtn As System.Windows.Forms.Button
+    Friend WithEvents SR_FormFeedInsBtn As System.Windows.Forms.Button
+    Friend WithEvents SaveProjectFileDialog As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents OpenProjectFileDialog As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents EC2_ScriptSubList As System.Windows.Forms.ListBox
+    Friend WithEvents EC3_ScriptSubList As System.Windows.Forms.ListBox
+    Friend WithEvents EC1_ScriptSubList As System.Windows.Forms.ListBox
+    Friend WithEvents ビルドBToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ビルド開始UToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents デバッグDToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents デバッグ開始SToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MC1_PrevField As System.Windows.Forms.GroupBox
+    Friend WithEvents MC1_InfoLabel As System.Windows.Forms.Label
+    Friend WithEvents MC1_PrevBtn As System.Windows.Forms.Button
+    Friend WithEvents MC2_PrevField As System.Windows.Forms.GroupBox
+    Friend WithEvents MC2_InfoLabel As System.Windows.Forms.Label
+    Friend WithEvents MC2_PrevBtn As System.Windows.Forms.Button
+    Friend WithEvents MC3_PrevField As System.Windows.Forms.GroupBox
+    Friend WithEvents MC3_InfoLabel As System.Windows.Forms.Label
+    Friend WithEvents MC3_PrevBtn As System.Windows.Forms.Button
+    Friend WithEvents ビルド開始UToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents デバッグ開始SToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents T_DummyField2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Voice_VolControlField As System.Windows.Forms.GroupBox
+    Friend WithEvents T_PlusLabel3 As System.Windows.Forms.Label
+    Friend WithEvents T_MinusLabel3 As System.Windows.Forms.Label
+    Friend WithEvents Voice_VolControl As System.Windows.Forms.TrackBar
+    Friend WithEvents ScreenSettingField As System.Windows.Forms.GroupBox
+    Friend WithEvents ScreenSizeField As System.Windows.Forms.GroupBox
+    Friend WithEvents ScreenSize2 As System.Windows.Forms.RadioButton
+    Friend WithEvents ScreenSize1 As System.Windows.Forms.RadioButton
+    Friend WithEvents ScreenRatioField As System.Windows.Forms.GroupBox
+    Friend WithEvents ScreenRatio2 As System.Windows.Forms.RadioButton
+    Friend WithEvents ScreenRatio1 As System.Windows.Forms.RadioButton
+    Friend WithEvents VC_OptCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents CS_ImgFieldPanel As System.Windows.Forms.Panel
+    Friend WithEvents CS_ImagePanel As System.Windows.Forms.Panel
+    Friend WithEvents CS_MsgWndPic As System.Windows.Forms.PictureBox
+End Class
