@@ -7,7 +7,7 @@ Partial Public Class MainForm
     ''' Lays out the three sets of word, voice and event panels from the form size. Nothing moves
     ''' until MeStartingFlag is True, and every control array used here must hold indices 0 to 2.
     ''' </summary>
-    Private Sub MainForm_Resize(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MainForm_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
 
         If MeStartingFlag = True Then
 

@@ -83,7 +83,7 @@ Partial Public Class MainForm
     ''' and then applies the lite limits. The plain copy only ever exists in the temp folder, and it
     ''' is deleted before this method returns.
     ''' </summary>
-    Private Sub MainForm_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MainForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
         CryptoKey = HexBinConvert.HexToString(PrimaryCode & SecondaryCode)
 

@@ -18,6 +18,9 @@ Partial Public Class MainForm
 	'アクティベーションされてるかどうか
 	
 	'キー関係
+	'暗号化キー(16進文字列、HexBinConvert.HexToStringでCryptoKeyになる)
+	Private Const PrimaryCode As String = "4D6A6C6974655F6474"
+	Private Const SecondaryCode As String = "5F4B65795F32303236"
 	
 #Region "Windows フォーム デザイナによって生成されたコード "
 #End Region

@@ -5,7 +5,7 @@ Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
 #Region "Variable"
-    Private us As UserSetting
+    Private us As New UserSetting
 #End Region
 
 #Region "Game Setting Info Generate"
