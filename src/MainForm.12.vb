@@ -23,6 +23,12 @@ Partial Public Class MainForm
     ''' window; everything after the dialog still runs.
     ''' </summary>
     Friend ShowDialogFunc As Func(Of CommonDialog, DialogResult) = Function(d) d.ShowDialog()
+    'フォームをダイアログとして表示する(テストでは置き換えて、閉じるまで待たずに操作する)
+    Friend ShowFormFunc As Func(Of Form, DialogResult) = Function(frm) frm.ShowDialog()
+    '文字列を入力してもらう(キャンセル時は"")
+    Friend InputBoxFunc As Func(Of String, String, String) = Function(Prompt, DefaultText) InputBox(Prompt, "", DefaultText)
+    'メッセージボックス(テストでは置き換えて答える)
+    Friend MessageFunc As Func(Of String, String, MessageBoxButtons, MessageBoxIcon, DialogResult) = Function(Text, Caption, Buttons, Icon) MessageBox.Show(Text, Caption, Buttons, Icon)
 
     Public Sub New()
         InitializeComponent()
