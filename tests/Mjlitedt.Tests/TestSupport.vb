@@ -17,9 +17,13 @@ Public Module TestSupport
         Return f
     End Function
 
-    ''' <summary>Closes the default MainForm as the user would, and disposes of it.</summary>
+    ''' <summary>
+    ''' Closes the default MainForm as the user would, and disposes of it. What earlier tests
+    ''' changed counts as saved, so that the close doesn't stop at the unsaved-project question.
+    ''' </summary>
     Public Sub CloseMainForm()
         Dim f As MainForm = Mjlite_dt.My.MyProject.Forms.MainForm
+        If f.Visible Then f.GetType().GetField("DefaultData", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, CallPrivate(f, "GetProjectData"))
         f.Close()
         Application.DoEvents()
         Mjlite_dt.My.MyProject.Forms.MainForm = Nothing
