@@ -220,6 +220,10 @@ Partial Public Class MainForm
     Private Sub EventConnectSetting()
         '--- タイトル画面・ゲームオーバー画面・スタッフロール ---
         '--- ゲーム画面 ---
+        'ゲームプレビュー
+        For i As Integer = 0 To 2
+            AddHandler GamePrevBtn(i).Click, AddressOf GamePrevBtn_Click
+        Next
         '--- 固定台詞 ---
         '--- イベント作成 ---
         '--- キャラ選択・音声 ---
