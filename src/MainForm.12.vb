@@ -222,6 +222,21 @@ Partial Public Class MainForm
         '--- ゲーム画面 ---
         '--- 固定台詞 ---
         '--- イベント作成 ---
+        For i As Integer = 0 To 2
+            AddHandler EventList(i).SelectedIndexChanged, AddressOf EventList_SelectedIndexChanged
+            AddHandler LabelList(i).SelectedIndexChanged, AddressOf LabelList_SelectedIndexChanged
+            AddHandler ScriptList(i).SelectedIndexChanged, AddressOf ScriptList_SelectedIndexChanged
+            AddHandler LabelAddBtn(i).Click, AddressOf LabelAddBtn_Click
+            AddHandler LabelDelBtn(i).Click, AddressOf LabelDelBtn_Click
+            AddHandler RouteSetBtn(i).Click, AddressOf RouteSetBtn_Click
+            AddHandler EventPrevBtn(i).Click, AddressOf EventPrevBtn_Click
+            AddHandler ScriptAddBtn(i).Click, AddressOf ScriptAddBtn_Click
+            AddHandler ScriptEditBtn(i).Click, AddressOf ScriptEditBtn_Click
+            AddHandler ScriptDelBtn(i).Click, AddressOf ScriptDelBtn_Click
+            AddHandler ScriptAllDelBtn(i).Click, AddressOf ScriptAllDelBtn_Click
+            AddHandler ScriptUpBtn(i).Click, AddressOf ScriptUpBtn_Click
+            AddHandler ScriptDownBtn(i).Click, AddressOf ScriptDownBtn_Click
+        Next
         '--- キャラ選択・音声 ---
     End Sub
 
@@ -322,6 +337,12 @@ Partial Public Class MainForm
         '--- ゲーム画面 ---
         '--- 固定台詞 ---
         '--- イベント作成 ---
+        For i As Integer = 0 To 2
+            '最初のイベント(オープニング)のラベルとスクリプトを表示する(既に選択済みでも表示し直す)
+            EventList(i).SelectedIndex = 0
+            ScriptShow(i, 0)
+            ScriptAddCmb(i).SelectedIndex = 1
+        Next
         '--- キャラ選択・音声 ---
         'プレビュー用の画像
         PictureDraw.PrevLoadPicture(IconPic, ps.IconImg)
