@@ -219,6 +219,13 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub EventConnectSetting()
         '--- タイトル画面・ゲームオーバー画面・スタッフロール ---
+        For Each n As NumericUpDown In {StartBtnLeftTxt, StartBtnTopTxt, ExitBtnLeftTxt, ExitBtnTopTxt, ExtraBtnLeftTxt, ExtraBtnTopTxt, T_BtnWidthTxt, T_BtnHeightTxt}
+            AddHandler n.ValueChanged, AddressOf T_BtnNumTxt_ValueChanged
+        Next
+        For Each t As TrackBar In {BGM_VolControl, SE_VolControl, Voice_VolControl}
+            AddHandler t.ValueChanged, AddressOf VolControl_ValueChanged
+        Next
+        AddHandler MsgSpeedControl.ValueChanged, AddressOf MsgSpeedControl_ValueChanged
         '--- ゲーム画面 ---
         '--- 固定台詞 ---
         '--- イベント作成 ---
@@ -319,6 +326,51 @@ Partial Public Class MainForm
         IfSettingFlag = True
         SetUserCtrlMaximum()
         '--- タイトル画面・ゲームオーバー画面・スタッフロール ---
+        TittleTxt.Text = ps.TittleText
+        TittleImgTxt.Text = GetFileName(ps.TittleImg, True)
+        PRImgTxt.Text = GetFileName(ps.PRImg, True)
+        TittleBGMTxt.Text = GetFileName(ps.TittleBGM, True)
+        TittleSETxt.Text = GetFileName(ps.TittleSE, True)
+        StartBtnImgTxt.Text = GetFileName(ps.StartBtnImg, True)
+        StartRolloverTxt.Text = GetFileName(ps.StartRolloverImg, True)
+        ExitBtnImgTxt.Text = GetFileName(ps.ExitBtnImg, True)
+        ExitRolloverTxt.Text = GetFileName(ps.ExitRolloverImg, True)
+        ExtraBtnImgTxt.Text = GetFileName(ps.ExtraBtnImg, True)
+        ExtraRolloverTxt.Text = GetFileName(ps.ExtraRolloverImg, True)
+        'ライト版の候補は"1"だけ
+        CharCountCmb.SelectedIndex = Math.Min(ps.CharCount, CharCountCmb.Items.Count) - 1
+        If ps.PlayMode = 1 Then PlayMode2.Checked = True Else PlayMode1.Checked = True
+        T_OptCheck1.Checked = ps.T_OptCheck1
+        VC_OptCheck.Checked = ps.VC_OptCheck
+        StartBtnLeftTxt.Value = ps.StartBtnLeft : StartBtnTopTxt.Value = ps.StartBtnTop
+        ExitBtnLeftTxt.Value = ps.ExitBtnLeft : ExitBtnTopTxt.Value = ps.ExitBtnTop
+        ExtraBtnLeftTxt.Value = ps.ExtraBtnLeft : ExtraBtnTopTxt.Value = ps.ExtraBtnTop
+        T_BtnWidthTxt.Value = ps.T_BtnWidth : T_BtnHeightTxt.Value = ps.T_BtnHeight
+        T_BtnLayout()
+        'ボタンの枠線(画像がない間)
+        StartBtnPic.BorderStyle = If(ps.StartBtnImg = "Nothing", BorderStyle.FixedSingle, BorderStyle.None)
+        ExitBtnPic.BorderStyle = If(ps.ExitBtnImg = "Nothing", BorderStyle.FixedSingle, BorderStyle.None)
+        ExtraBtnPic.BorderStyle = If(ps.ExtraBtnImg = "Nothing", BorderStyle.FixedSingle, BorderStyle.None)
+        BGM_VolControl.Value = ps.BGMVolume \ 100
+        SE_VolControl.Value = ps.SEVolume \ 100
+        Voice_VolControl.Value = ps.VoiceVolume \ 100
+        MsgSpeedControl.Value = ps.MsgSpeed \ 10
+        '画面サイズ(ラジオボタンを全部設定してから、プレビューの大きさを一度変える)
+        If ps.Resol_Width = ps.Resol_Height Then ScreenRatio1.Checked = True Else ScreenRatio2.Checked = True
+        ScreenSize1.Checked = (ps.ScreenSize = 0) : ScreenSize2.Checked = (ps.ScreenSize = 1) : ScreenSize3.Checked = (ps.ScreenSize = 2)
+        ScreenSizeTextSetting()
+        CtrlResetting()
+        GO_OptCheck.Checked = ps.GO_OptCheck
+        GO_CommonImgTxt.Text = GetFileName(ps.GO_CommonImg, True)
+        GO_Char1ImgTxt.Text = GetFileName(ps.GO_Char1Img, True)
+        GO_Char2ImgTxt.Text = GetFileName(ps.GO_Char2Img, True)
+        GO_Char3ImgTxt.Text = GetFileName(ps.GO_Char3Img, True)
+        GO_Char1Prev.Checked = (ps.GO_PrevChar = 0) : GO_Char2Prev.Checked = (ps.GO_PrevChar = 1) : GO_Char3Prev.Checked = (ps.GO_PrevChar = 2)
+        GO_BGMTxt.Text = GetFileName(ps.GO_BGM, True)
+        SR_EditTxt.Text = ps.StaffrollMsg.Replace("<br>", vbCrLf)
+        If ps.StaffrollMode = 1 Then SR_Mode2.Checked = True Else SR_Mode1.Checked = True
+        SR_BGMTxt.Text = GetFileName(ps.SR_BGM, True)
+        SR_PrevImgTxt.Text = GetFileName(ps.SR_PrevImg, True)
         '--- ゲーム画面 ---
         '--- 固定台詞 ---
         '--- イベント作成 ---
