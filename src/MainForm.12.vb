@@ -143,36 +143,28 @@ Partial Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Shows the life pictures the life option asks for: with option 0 one picture and its count,
-    ''' with option 1 one picture a life up to the count (six at the most).
+    ''' Shows the life pictures the life option asks for: with option 0 one picture (life image 1)
+    ''' and its count, with option 1 one picture a life up to the count (six at the most), sized by
+    ''' LifeImgSize and placed as the game places them (MC_LifePicSetting). The common design page
+    ''' shows character 1's counts without images.
     ''' </summary>
     Private Sub LifeCtrlResetting()
-        Dim P_Pics() As PictureBox = {MC_PLifePic0, MC_PLifePic1, MC_PLifePic2, MC_PLifePic3, MC_PLifePic4, MC_PLifePic5}
-        Dim C_Pics() As PictureBox = {MC_CLifePic0, MC_CLifePic1, MC_CLifePic2, MC_CLifePic3, MC_CLifePic4, MC_CLifePic5}
-        For k As Integer = 0 To 5
-            P_Pics(k).Visible = (ps.LifeOpt = 1 And k < ps.P_LifeCount(0))
-            C_Pics(k).Visible = (ps.LifeOpt = 1 And k < ps.C_LifeCount(0))
-        Next
-        MC_PLifePic.Visible = (ps.LifeOpt = 0)
-        MC_CLifePic.Visible = (ps.LifeOpt = 0)
+        MC_LifePicSetting({MC_PLifePic0, MC_PLifePic1, MC_PLifePic2, MC_PLifePic3, MC_PLifePic4, MC_PLifePic5}, Nothing, ps.P_LifeCount(0), False, MC_PLifePic, False)
+        MC_LifePicSetting({MC_CLifePic0, MC_CLifePic1, MC_CLifePic2, MC_CLifePic3, MC_CLifePic4, MC_CLifePic5}, Nothing, ps.C_LifeCount(0), False, MC_CLifePic, True)
         MC_PLifeCountPic.Visible = (ps.LifeOpt = 0)
         MC_CLifeCountPic.Visible = (ps.LifeOpt = 0)
+        DrawLifeCount(MC_PLifeCountPic, "×" & CStr(ps.P_LifeCount(0)))
+        DrawLifeCount(MC_CLifeCountPic, CStr(ps.C_LifeCount(0)) & "×")
         For i As Integer = 0 To 2
-            P_Pics = {P_LifePic0(i), P_LifePic1(i), P_LifePic2(i), P_LifePic3(i), P_LifePic4(i), P_LifePic5(i)}
-            C_Pics = {C_LifePic0(i), C_LifePic1(i), C_LifePic2(i), C_LifePic3(i), C_LifePic4(i), C_LifePic5(i)}
-            For k As Integer = 0 To 5
-                P_Pics(k).Visible = (ps.LifeOpt = 1 And k < ps.P_LifeCount(i))
-                C_Pics(k).Visible = (ps.LifeOpt = 1 And k < ps.C_LifeCount(i))
-            Next
-            P_LifePic(i).Visible = (ps.LifeOpt = 0)
-            C_LifePic(i).Visible = (ps.LifeOpt = 0)
+            MC_LifePicSetting({P_LifePic0(i), P_LifePic1(i), P_LifePic2(i), P_LifePic3(i), P_LifePic4(i), P_LifePic5(i)},
+                {TempPLifePic0(i), TempPLifePic1(i), TempPLifePic2(i), TempPLifePic3(i), TempPLifePic4(i), TempPLifePic5(i)}, ps.P_LifeCount(i), ps.P_OptCheck(i), P_LifePic(i), False)
+            MC_LifePicSetting({C_LifePic0(i), C_LifePic1(i), C_LifePic2(i), C_LifePic3(i), C_LifePic4(i), C_LifePic5(i)},
+                {TempCLifePic0(i), TempCLifePic1(i), TempCLifePic2(i), TempCLifePic3(i), TempCLifePic4(i), TempCLifePic5(i)}, ps.C_LifeCount(i), ps.C_OptCheck(i), C_LifePic(i), True)
             P_LifeCountPic(i).Visible = (ps.LifeOpt = 0)
             C_LifeCountPic(i).Visible = (ps.LifeOpt = 0)
             DrawLifeCount(P_LifeCountPic(i), "×" & CStr(ps.P_LifeCount(i)))
             DrawLifeCount(C_LifeCountPic(i), CStr(ps.C_LifeCount(i)) & "×")
         Next
-        DrawLifeCount(MC_PLifeCountPic, "×" & CStr(ps.P_LifeCount(0)))
-        DrawLifeCount(MC_CLifeCountPic, CStr(ps.C_LifeCount(0)) & "×")
     End Sub
 
     ''' <summary>
@@ -220,6 +212,65 @@ Partial Public Class MainForm
     Private Sub EventConnectSetting()
         '--- タイトル画面・ゲームオーバー画面・スタッフロール ---
         '--- ゲーム画面 ---
+        AddHandler LifeImgSizeControl.ValueChanged, AddressOf LifeImgSizeControl_ValueChanged
+        AddHandler StandImgWidthTxt.ValueChanged, AddressOf StandImgWidthTxt_ValueChanged
+        AddHandler StandImgHeightTxt.ValueChanged, AddressOf StandImgHeightTxt_ValueChanged
+        For i As Integer = 0 To 2
+            AddHandler JankenModeCmb(i).SelectedIndexChanged, AddressOf JankenModeCmb_SelectedIndexChanged
+            AddHandler MainImgSetBtn(i).Click, AddressOf MainImgSetBtn_Click
+            AddHandler FaceImgSetBtn(i).Click, AddressOf FaceImgSetBtn_Click
+            AddHandler P_LifeCountCmb(i).SelectedIndexChanged, AddressOf P_LifeCountCmb_SelectedIndexChanged
+            AddHandler C_LifeCountCmb(i).SelectedIndexChanged, AddressOf C_LifeCountCmb_SelectedIndexChanged
+            AddHandler P_OptCheck(i).CheckedChanged, AddressOf P_OptCheck_CheckedChanged
+            AddHandler C_OptCheck(i).CheckedChanged, AddressOf C_OptCheck_CheckedChanged
+            AddHandler P_LifeImg1SetBtn(i).Click, AddressOf P_LifeImg1SetBtn_Click
+            AddHandler P_LifeImg2SetBtn(i).Click, AddressOf P_LifeImg2SetBtn_Click
+            AddHandler P_LifeImg3SetBtn(i).Click, AddressOf P_LifeImg3SetBtn_Click
+            AddHandler P_LifeImg4SetBtn(i).Click, AddressOf P_LifeImg4SetBtn_Click
+            AddHandler P_LifeImg5SetBtn(i).Click, AddressOf P_LifeImg5SetBtn_Click
+            AddHandler P_LifeImg6SetBtn(i).Click, AddressOf P_LifeImg6SetBtn_Click
+            AddHandler C_LifeImg1SetBtn(i).Click, AddressOf C_LifeImg1SetBtn_Click
+            AddHandler C_LifeImg2SetBtn(i).Click, AddressOf C_LifeImg2SetBtn_Click
+            AddHandler C_LifeImg3SetBtn(i).Click, AddressOf C_LifeImg3SetBtn_Click
+            AddHandler C_LifeImg4SetBtn(i).Click, AddressOf C_LifeImg4SetBtn_Click
+            AddHandler C_LifeImg5SetBtn(i).Click, AddressOf C_LifeImg5SetBtn_Click
+            AddHandler C_LifeImg6SetBtn(i).Click, AddressOf C_LifeImg6SetBtn_Click
+            AddHandler WaitTimeTxt(i).ValueChanged, AddressOf WaitTimeTxt_ValueChanged
+            AddHandler PW_ImgSetBtn(i).Click, AddressOf PW_ImgSetBtn_Click
+            AddHandler PW_FaceImgSetBtn(i).Click, AddressOf PW_FaceImgSetBtn_Click
+            AddHandler CW_ImgSetBtn(i).Click, AddressOf CW_ImgSetBtn_Click
+            AddHandler CW_FaceImgSetBtn(i).Click, AddressOf CW_FaceImgSetBtn_Click
+            AddHandler DrawImgSetBtn(i).Click, AddressOf DrawImgSetBtn_Click
+            AddHandler DrawFaceImgSetBtn(i).Click, AddressOf DrawFaceImgSetBtn_Click
+            AddHandler TurnsLeftImgSetBtn(i).Click, AddressOf TurnsLeftImgSetBtn_Click
+            AddHandler TurnsRightImgSetBtn(i).Click, AddressOf TurnsRightImgSetBtn_Click
+            AddHandler P_LeftFaceImgSetBtn(i).Click, AddressOf P_LeftFaceImgSetBtn_Click
+            AddHandler P_RightFaceImgSetBtn(i).Click, AddressOf P_RightFaceImgSetBtn_Click
+            AddHandler C_LeftFaceImgSetBtn(i).Click, AddressOf C_LeftFaceImgSetBtn_Click
+            AddHandler C_RightFaceImgSetBtn(i).Click, AddressOf C_RightFaceImgSetBtn_Click
+            AddHandler C_CenterFaceImgSetBtn(i).Click, AddressOf C_CenterFaceImgSetBtn_Click
+            AddHandler OpeningCmb(i).SelectedIndexChanged, AddressOf OpeningCmb_SelectedIndexChanged
+            AddHandler MoreOptCheck(i).CheckedChanged, AddressOf MoreOptCheck_CheckedChanged
+            AddHandler SubEndingCmb(i).SelectedIndexChanged, AddressOf SubEndingCmb_SelectedIndexChanged
+            AddHandler Event1Cmb(i).SelectedIndexChanged, AddressOf Event1Cmb_SelectedIndexChanged
+            AddHandler Event2Cmb(i).SelectedIndexChanged, AddressOf Event2Cmb_SelectedIndexChanged
+            AddHandler Event3Cmb(i).SelectedIndexChanged, AddressOf Event3Cmb_SelectedIndexChanged
+            AddHandler Event4Cmb(i).SelectedIndexChanged, AddressOf Event4Cmb_SelectedIndexChanged
+            AddHandler Event5Cmb(i).SelectedIndexChanged, AddressOf Event5Cmb_SelectedIndexChanged
+            AddHandler Event6Cmb(i).SelectedIndexChanged, AddressOf Event6Cmb_SelectedIndexChanged
+            AddHandler Event7Cmb(i).SelectedIndexChanged, AddressOf Event7Cmb_SelectedIndexChanged
+            AddHandler Event8Cmb(i).SelectedIndexChanged, AddressOf Event8Cmb_SelectedIndexChanged
+            AddHandler Event9Cmb(i).SelectedIndexChanged, AddressOf Event9Cmb_SelectedIndexChanged
+            AddHandler Event10Cmb(i).SelectedIndexChanged, AddressOf Event10Cmb_SelectedIndexChanged
+            AddHandler MoreEventImgSetBtn(i).Click, AddressOf MoreEventImgSetBtn_Click
+            AddHandler MoreEventFaceImgSetBtn(i).Click, AddressOf MoreEventFaceImgSetBtn_Click
+            AddHandler MoreYesImgSetBtn(i).Click, AddressOf MoreYesImgSetBtn_Click
+            AddHandler MoreYesFaceImgSetBtn(i).Click, AddressOf MoreYesFaceImgSetBtn_Click
+            AddHandler MoreNoImgSetBtn(i).Click, AddressOf MoreNoImgSetBtn_Click
+            AddHandler MoreNoFaceImgSetBtn(i).Click, AddressOf MoreNoFaceImgSetBtn_Click
+            AddHandler PlayBGMSetBtn(i).Click, AddressOf PlayBGMSetBtn_Click
+            AddHandler MoreBGMSetBtn(i).Click, AddressOf MoreBGMSetBtn_Click
+        Next
         '--- 固定台詞 ---
         '--- イベント作成 ---
         '--- キャラ選択・音声 ---
@@ -320,6 +371,89 @@ Partial Public Class MainForm
         SetUserCtrlMaximum()
         '--- タイトル画面・ゲームオーバー画面・スタッフロール ---
         '--- ゲーム画面 ---
+        MC_OptCheck1.Checked = ps.MC_OptCheck1
+        MC_OptCheck2.Checked = ps.MC_OptCheck2
+        MC_OptCheck3.Checked = ps.MC_OptCheck3
+        MC_OptCheck4.Checked = ps.MC_OptCheck4
+        RockImgTxt.Text = GetFileName(ps.RockImg, True)
+        ScissorsImgTxt.Text = GetFileName(ps.ScissorsImg, True)
+        PaperImgTxt.Text = GetFileName(ps.PaperImg, True)
+        MC_FrameImgTxt.Text = GetFileName(ps.MC_FrameImg, True)
+        MC_MsgWndBGColorLabel.BackColor = Color.FromArgb(ps.MC_MsgWndBGColorA, ps.MC_MsgWndBGColorR, ps.MC_MsgWndBGColorG, ps.MC_MsgWndBGColorB)
+        MC_BgOptCheck.Checked = ps.MC_BgOptCheck
+        MC_FontColorLabel.BackColor = Color.FromArgb(ps.MC_FontColorA, ps.MC_FontColorR, ps.MC_FontColorG, ps.MC_FontColorB)
+        MC_FontStyleCmb.SelectedIndex = ps.MC_FontStyle
+        MC_ShadowColorLabel.BackColor = Color.FromArgb(ps.MC_ShadowColorA, ps.MC_ShadowColorR, ps.MC_ShadowColorG, ps.MC_ShadowColorB)
+        MC_ShadowOptCheck.Checked = ps.MC_ShadowOpt
+        MC_RectColorLabel.BackColor = Color.FromArgb(ps.MC_RectColorA, ps.MC_RectColorR, ps.MC_RectColorG, ps.MC_RectColorB)
+        LifeOptCmb.SelectedIndex = ps.LifeOpt
+        LifeFontStyleCmb.SelectedIndex = ps.LifeFontStyle
+        LifeImgSizeControl.Value = ps.LifeImgSize
+        StandImgWidthTxt.Value = ps.StandImgWidth
+        StandImgHeightTxt.Value = ps.StandImgHeight
+        ChoiceSETxt.Text = GetFileName(ps.ChoiceSE, True)
+        ClickSETxt.Text = GetFileName(ps.ClickSE, True)
+        For i As Integer = 0 To 2
+            JankenModeCmb(i).SelectedIndex = ps.JankenMode(i)
+            MainImgTxt(i).Text = GetFileName(ps.MainImg(i), True)
+            FaceImgTxt(i).Text = GetFileName(ps.COMFaceImg(i), True)
+            P_LifeCountCmb(i).SelectedIndex = ps.P_LifeCount(i) - 1
+            C_LifeCountCmb(i).SelectedIndex = ps.C_LifeCount(i) - 1
+            P_OptCheck(i).Checked = ps.P_OptCheck(i)
+            C_OptCheck(i).Checked = ps.C_OptCheck(i)
+            P_LifeImg1Txt(i).Text = GetFileName(ps.P_LifeImg1(i), True)
+            P_LifeImg2Txt(i).Text = GetFileName(ps.P_LifeImg2(i), True)
+            P_LifeImg3Txt(i).Text = GetFileName(ps.P_LifeImg3(i), True)
+            P_LifeImg4Txt(i).Text = GetFileName(ps.P_LifeImg4(i), True)
+            P_LifeImg5Txt(i).Text = GetFileName(ps.P_LifeImg5(i), True)
+            P_LifeImg6Txt(i).Text = GetFileName(ps.P_LifeImg6(i), True)
+            C_LifeImg1Txt(i).Text = GetFileName(ps.C_LifeImg1(i), True)
+            C_LifeImg2Txt(i).Text = GetFileName(ps.C_LifeImg2(i), True)
+            C_LifeImg3Txt(i).Text = GetFileName(ps.C_LifeImg3(i), True)
+            C_LifeImg4Txt(i).Text = GetFileName(ps.C_LifeImg4(i), True)
+            C_LifeImg5Txt(i).Text = GetFileName(ps.C_LifeImg5(i), True)
+            C_LifeImg6Txt(i).Text = GetFileName(ps.C_LifeImg6(i), True)
+            WaitTimeTxt(i).Value = ps.WaitTime(i)
+            PW_ImgTxt(i).Text = GetFileName(ps.PW_Img(i), True)
+            PW_FaceImgTxt(i).Text = GetFileName(ps.PW_COMFaceImg(i), True)
+            CW_ImgTxt(i).Text = GetFileName(ps.CW_Img(i), True)
+            CW_FaceImgTxt(i).Text = GetFileName(ps.CW_COMFaceImg(i), True)
+            DrawImgTxt(i).Text = GetFileName(ps.DrawImg(i), True)
+            DrawFaceImgTxt(i).Text = GetFileName(ps.Draw_COMFaceImg(i), True)
+            TurnsLeftImgTxt(i).Text = GetFileName(ps.TurnsLeftImg(i), True)
+            TurnsRightImgTxt(i).Text = GetFileName(ps.TurnsRightImg(i), True)
+            P_LeftFaceImgTxt(i).Text = GetFileName(ps.P_LeftFaceImg(i), True)
+            P_RightFaceImgTxt(i).Text = GetFileName(ps.P_RightFaceImg(i), True)
+            C_LeftFaceImgTxt(i).Text = GetFileName(ps.C_LeftFaceImg(i), True)
+            C_RightFaceImgTxt(i).Text = GetFileName(ps.C_RightFaceImg(i), True)
+            C_CenterFaceImgTxt(i).Text = GetFileName(ps.C_CenterFaceImg(i), True)
+            OpeningCmb(i).SelectedIndex = If(ps.Opening(i), 0, 1)
+            MoreOptCheck(i).Checked = ps.MoreOptCheck(i)
+            SubEndingCmb(i).SelectedIndex = If(ps.SubEnding(i), 0, 1)
+            Event1Cmb(i).SelectedIndex = MC_EventCmbIndex(ps.Event1(i))
+            Event2Cmb(i).SelectedIndex = MC_EventCmbIndex(ps.Event2(i))
+            Event3Cmb(i).SelectedIndex = MC_EventCmbIndex(ps.Event3(i))
+            Event4Cmb(i).SelectedIndex = MC_EventCmbIndex(ps.Event4(i))
+            Event5Cmb(i).SelectedIndex = MC_EventCmbIndex(ps.Event5(i))
+            Event6Cmb(i).SelectedIndex = MC_EventCmbIndex(ps.Event6(i))
+            Event7Cmb(i).SelectedIndex = MC_EventCmbIndex(ps.Event7(i))
+            Event8Cmb(i).SelectedIndex = MC_EventCmbIndex(ps.Event8(i))
+            Event9Cmb(i).SelectedIndex = MC_EventCmbIndex(ps.Event9(i))
+            Event10Cmb(i).SelectedIndex = MC_EventCmbIndex(ps.Event10(i))
+            MoreEventImgTxt(i).Text = GetFileName(ps.MoreEventImg(i), True)
+            MoreEventFaceImgTxt(i).Text = GetFileName(ps.MoreEventCOMFaceImg(i), True)
+            MoreYesImgTxt(i).Text = GetFileName(ps.MoreYesImg(i), True)
+            MoreYesFaceImgTxt(i).Text = GetFileName(ps.MoreYesCOMFaceImg(i), True)
+            MoreNoImgTxt(i).Text = GetFileName(ps.MoreNoImg(i), True)
+            MoreNoFaceImgTxt(i).Text = GetFileName(ps.MoreNoCOMFaceImg(i), True)
+            PlayBGMTxt(i).Text = GetFileName(ps.PlayBGM(i), True)
+            MoreBGMTxt(i).Text = GetFileName(ps.MoreBGM(i), True)
+            MC_CtrlEnabledSetting(i)
+            MsgWndPic(i).BackColor = Color.FromArgb(ps.MC_MsgWndBGColorA, ps.MC_MsgWndBGColorR, ps.MC_MsgWndBGColorG, ps.MC_MsgWndBGColorB)
+            'メイン画像は表示と同じ大きさで読み込む(デザイナの30x30ではぼやける)
+            TempMainPic(i).Size = MainPic(i).Size
+        Next
+        MC_FaceVisibleSetting()
         '--- 固定台詞 ---
         '--- イベント作成 ---
         '--- キャラ選択・音声 ---

@@ -87,8 +87,6 @@ Partial Public Class MainForm
         End If
         '画面の初期化
         If IfSettingFlag = False Then
-            'ライフ
-            LifeCtrlResetting()
             'タイトル、ボタン画像
             'ImageCopy関数はVB側の画像のサイズを指定する必要がある
             ImageCopy(TempTittlePic, TittlePic)
@@ -146,6 +144,8 @@ Partial Public Class MainForm
                 DrawLifeCount(P_LifeCountPic(i), "×" & CStr(ps.P_LifeCount(i)))
                 DrawLifeCount(C_LifeCountPic(i), CStr(ps.C_LifeCount(i)) & "×")
             Next
+            'ライフ(上のライフ画像のコピーの後に、個別設定がオフならライフイメージ1で描き直す)
+            LifeCtrlResetting()
         End If
         'サイズ変更の内部処理終了のためフラグをFalseに戻す
         ScrSizeSettingFlag = False
