@@ -183,6 +183,9 @@ Partial Public Class MainForm
         md_CS_MsgWnd.FontColor = Color.FromArgb(ps.CS_FontColorA, ps.CS_FontColorR, ps.CS_FontColorG, ps.CS_FontColorB)
         md_CS_MsgWnd.ShadowOpt = ps.CS_ShadowOpt
         md_CS_MsgWnd.ShadowColor = Color.FromArgb(ps.CS_ShadowColorA, ps.CS_ShadowColorR, ps.CS_ShadowColorG, ps.CS_ShadowColorB)
+        ' The background as the build writes it: with CS_BgOptCheck, any colour but a transparent
+        ' one shows at A = 150.
+        CS_MsgWndPic.BackColor = Color.FromArgb(If(ps.CS_BgOptCheck And ps.CS_MsgWndBGColorA <> 0, 150, ps.CS_MsgWndBGColorA), ps.CS_MsgWndBGColorR, ps.CS_MsgWndBGColorG, ps.CS_MsgWndBGColorB)
         Select Case ps.MsgPrevChar
             Case 1
                 md_CS_MsgWnd.DrawMsgStr(md_CS_MsgWnd.CarriageReturnConv(ps.Char2Msg))
@@ -223,6 +226,43 @@ Partial Public Class MainForm
         '--- 固定台詞 ---
         '--- イベント作成 ---
         '--- キャラ選択・音声 ---
+        AddHandler Char1BtnLeftTxt.ValueChanged, AddressOf Char1BtnLeftTxt_ValueChanged
+        AddHandler Char1BtnTopTxt.ValueChanged, AddressOf Char1BtnTopTxt_ValueChanged
+        AddHandler Char2BtnLeftTxt.ValueChanged, AddressOf Char2BtnLeftTxt_ValueChanged
+        AddHandler Char2BtnTopTxt.ValueChanged, AddressOf Char2BtnTopTxt_ValueChanged
+        AddHandler Char3BtnLeftTxt.ValueChanged, AddressOf Char3BtnLeftTxt_ValueChanged
+        AddHandler Char3BtnTopTxt.ValueChanged, AddressOf Char3BtnTopTxt_ValueChanged
+        AddHandler CS_BtnWidthTxt.ValueChanged, AddressOf CS_BtnWidthTxt_ValueChanged
+        AddHandler CS_BtnHeightTxt.ValueChanged, AddressOf CS_BtnHeightTxt_ValueChanged
+        AddHandler IntroLeftTxt.ValueChanged, AddressOf IntroLeftTxt_ValueChanged
+        AddHandler IntroTopTxt.ValueChanged, AddressOf IntroTopTxt_ValueChanged
+        AddHandler IntroWidthTxt.ValueChanged, AddressOf IntroWidthTxt_ValueChanged
+        AddHandler IntroHeightTxt.ValueChanged, AddressOf IntroHeightTxt_ValueChanged
+        AddHandler DecidLeftTxt.ValueChanged, AddressOf DecidLeftTxt_ValueChanged
+        AddHandler DecidTopTxt.ValueChanged, AddressOf DecidTopTxt_ValueChanged
+        AddHandler DecidWidthTxt.ValueChanged, AddressOf DecidWidthTxt_ValueChanged
+        AddHandler DecidHeightTxt.ValueChanged, AddressOf DecidHeightTxt_ValueChanged
+        AddHandler CS_MsgWndLeftTxt.ValueChanged, AddressOf CS_MsgWndLeftTxt_ValueChanged
+        AddHandler CS_MsgWndTopTxt.ValueChanged, AddressOf CS_MsgWndTopTxt_ValueChanged
+        AddHandler CS_MsgWndWidthTxt.ValueChanged, AddressOf CS_MsgWndWidthTxt_ValueChanged
+        AddHandler CS_MsgWndHeightTxt.ValueChanged, AddressOf CS_MsgWndHeightTxt_ValueChanged
+        For vc As Integer = 0 To 2
+            AddHandler StartingVoiceSetBtn(vc).Click, AddressOf StartingVoiceSetBtn_Click
+            AddHandler JankenVoice1SetBtn(vc).Click, AddressOf JankenVoice1SetBtn_Click
+            AddHandler JankenVoice2SetBtn(vc).Click, AddressOf JankenVoice2SetBtn_Click
+            AddHandler JankenVoice3SetBtn(vc).Click, AddressOf JankenVoice3SetBtn_Click
+            AddHandler PWVoiceSetBtn(vc).Click, AddressOf PWVoiceSetBtn_Click
+            AddHandler CWVoiceSetBtn(vc).Click, AddressOf CWVoiceSetBtn_Click
+            AddHandler DrawVoiceSetBtn(vc).Click, AddressOf DrawVoiceSetBtn_Click
+            AddHandler TimeOverVoiceSetBtn(vc).Click, AddressOf TimeOverVoiceSetBtn_Click
+            AddHandler PWNextVoiceSetBtn(vc).Click, AddressOf PWNextVoiceSetBtn_Click
+            AddHandler CWNextVoiceSetBtn(vc).Click, AddressOf CWNextVoiceSetBtn_Click
+            AddHandler TurnsVoice1SetBtn(vc).Click, AddressOf TurnsVoice1SetBtn_Click
+            AddHandler TurnsVoice2SetBtn(vc).Click, AddressOf TurnsVoice2SetBtn_Click
+            AddHandler MoreEventVoiceSetBtn(vc).Click, AddressOf MoreEventVoiceSetBtn_Click
+            AddHandler MoreYesVoiceSetBtn(vc).Click, AddressOf MoreYesVoiceSetBtn_Click
+            AddHandler MoreNoVoiceSetBtn(vc).Click, AddressOf MoreNoVoiceSetBtn_Click
+        Next
     End Sub
 
     '配列のどの要素か(キャラ番号)を返す
@@ -323,6 +363,77 @@ Partial Public Class MainForm
         '--- 固定台詞 ---
         '--- イベント作成 ---
         '--- キャラ選択・音声 ---
+        CS_OptCheck1.Checked = ps.CS_OptCheck1
+        CS_OptCheck2.Checked = ps.CS_OptCheck2
+        CS_OptCheck3.Checked = ps.CS_OptCheck3
+        CS_OptCheck4.Checked = ps.CS_OptCheck4
+        CS_OptCheck5.Checked = ps.CS_OptCheck5
+        CS_BGImgTxt.Text = GetFileName(ps.CS_BGImg, True)
+        CS_BGColorLabel.BackColor = Color.FromArgb(ps.CS_BGColorA, ps.CS_BGColorR, ps.CS_BGColorG, ps.CS_BGColorB)
+        CS_BgPic.BackColor = CS_BGColorLabel.BackColor
+        Char1BtnImgTxt.Text = GetFileName(ps.Char1BtnImg, True)
+        Char2BtnImgTxt.Text = GetFileName(ps.Char2BtnImg, True)
+        Char3BtnImgTxt.Text = GetFileName(ps.Char3BtnImg, True)
+        Char1RolloverTxt.Text = GetFileName(ps.Char1RolloverImg, True)
+        Char2RolloverTxt.Text = GetFileName(ps.Char2RolloverImg, True)
+        Char3RolloverTxt.Text = GetFileName(ps.Char3RolloverImg, True)
+        Char1BtnLeftTxt.Value = ps.Char1BtnLeft : Char1BtnTopTxt.Value = ps.Char1BtnTop
+        Char2BtnLeftTxt.Value = ps.Char2BtnLeft : Char2BtnTopTxt.Value = ps.Char2BtnTop
+        Char3BtnLeftTxt.Value = ps.Char3BtnLeft : Char3BtnTopTxt.Value = ps.Char3BtnTop
+        CS_BtnWidthTxt.Value = ps.CS_BtnWidth : CS_BtnHeightTxt.Value = ps.CS_BtnHeight
+        CharBtn_ZOrderSetting()
+        Char1IntroImgTxt.Text = GetFileName(ps.Char1IntroImg, True)
+        Char2IntroImgTxt.Text = GetFileName(ps.Char2IntroImg, True)
+        Char3IntroImgTxt.Text = GetFileName(ps.Char3IntroImg, True)
+        Char1DecidImgTxt.Text = GetFileName(ps.Char1DecidImg, True)
+        Char2DecidImgTxt.Text = GetFileName(ps.Char2DecidImg, True)
+        Char3DecidImgTxt.Text = GetFileName(ps.Char3DecidImg, True)
+        IntroLeftTxt.Value = ps.IntroLeft : IntroTopTxt.Value = ps.IntroTop
+        IntroWidthTxt.Value = ps.IntroWidth : IntroHeightTxt.Value = ps.IntroHeight
+        DecidLeftTxt.Value = ps.DecidLeft : DecidTopTxt.Value = ps.DecidTop
+        DecidWidthTxt.Value = ps.DecidWidth : DecidHeightTxt.Value = ps.DecidHeight
+        '紹介・決定画像のプレビューはキャラ1から
+        Char1IntroPrev.Checked = True
+        Char1DecidPrev.Checked = True
+        CharIntroPrev.Checked = (ps.CharPrevMode = 0)
+        CharDecidPrev.Checked = (ps.CharPrevMode = 1)
+        CharPrevModeSetting()
+        CS_FrameImgTxt.Text = GetFileName(ps.CS_FrameImg, True)
+        CS_MsgWndLeftTxt.Value = ps.CS_MsgWndLeft : CS_MsgWndTopTxt.Value = ps.CS_MsgWndTop
+        CS_MsgWndWidthTxt.Value = ps.CS_MsgWndWidth : CS_MsgWndHeightTxt.Value = ps.CS_MsgWndHeight
+        SelectFormCtrlSetting()
+        CS_MsgWndBGColorLabel.BackColor = Color.FromArgb(ps.CS_MsgWndBGColorA, ps.CS_MsgWndBGColorR, ps.CS_MsgWndBGColorG, ps.CS_MsgWndBGColorB)
+        CS_BgOptCheck.Checked = ps.CS_BgOptCheck
+        CS_FontColorLabel.BackColor = Color.FromArgb(ps.CS_FontColorA, ps.CS_FontColorR, ps.CS_FontColorG, ps.CS_FontColorB)
+        CS_FontStyleCmb.SelectedIndex = ps.CS_FontStyle
+        CS_ShadowColorLabel.BackColor = Color.FromArgb(ps.CS_ShadowColorA, ps.CS_ShadowColorR, ps.CS_ShadowColorG, ps.CS_ShadowColorB)
+        CS_ShadowOptCheck.Checked = ps.CS_ShadowOpt
+        Char1MsgTxt.Text = ps.Char1Msg : Char2MsgTxt.Text = ps.Char2Msg : Char3MsgTxt.Text = ps.Char3Msg
+        Char1MsgPrev.Checked = (ps.MsgPrevChar = 0)
+        Char2MsgPrev.Checked = (ps.MsgPrevChar = 1)
+        Char3MsgPrev.Checked = (ps.MsgPrevChar = 2)
+        CS_BGMTxt.Text = GetFileName(ps.CS_BGM, True)
+        CS_SETxt.Text = GetFileName(ps.CS_SE, True)
+        Char1VoiceTxt.Text = GetFileName(ps.Char1Voice, True)
+        Char2VoiceTxt.Text = GetFileName(ps.Char2Voice, True)
+        Char3VoiceTxt.Text = GetFileName(ps.Char3Voice, True)
+        For vc As Integer = 0 To 2
+            StartingVoiceTxt(vc).Text = GetFileName(ps.StartingVoice(vc), True)
+            JankenVoice2Txt(vc).Text = GetFileName(ps.JankenVoice2(vc), True)
+            JankenVoice3Txt(vc).Text = GetFileName(ps.JankenVoice3(vc), True)
+            PW_VoiceTxt(vc).Text = GetFileName(ps.PW_Voice(vc), True)
+            CW_VoiceTxt(vc).Text = GetFileName(ps.CW_Voice(vc), True)
+            DrawVoiceTxt(vc).Text = GetFileName(ps.DrawVoice(vc), True)
+            TimeOverVoiceTxt(vc).Text = GetFileName(ps.TimeOverVoice(vc), True)
+            PW_NextVoiceTxt(vc).Text = GetFileName(ps.PW_NextVoice(vc), True)
+            CW_NextVoiceTxt(vc).Text = GetFileName(ps.CW_NextVoice(vc), True)
+            TurnsVoice1Txt(vc).Text = GetFileName(ps.TurnsVoice1(vc), True)
+            TurnsVoice2Txt(vc).Text = GetFileName(ps.TurnsVoice2(vc), True)
+            MoreYesVoiceTxt(vc).Text = GetFileName(ps.MoreYesVoice(vc), True)
+            MoreNoVoiceTxt(vc).Text = GetFileName(ps.MoreNoVoice(vc), True)
+        Next
+        VoiceListRefresh()
+        VoiceCtrlEnabledSetting(ps.VC_OptCheck)
         'プレビュー用の画像
         PictureDraw.PrevLoadPicture(IconPic, ps.IconImg)
         PicLoad(TempTittlePic, ps.TittleImg, False)
