@@ -3,6 +3,17 @@
 ''' to the project's values; then EventErrorCheck's rules for routes and choices.
 ''' </summary>
 Public Class BuildTests
+    Implements IDisposable
+
+    ' The project and the message boxes as they were, put back after each test so that a later
+    ' close does not ask about an unsaved project.
+    Private ReadOnly OldProject As ProjectSetting = StartMainForm().ps
+    Private ReadOnly OldMessage As Func(Of String, String, MessageBoxButtons, MessageBoxIcon, DialogResult) = StartMainForm().MessageFunc
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        StartMainForm().ps = OldProject
+        StartMainForm().MessageFunc = OldMessage
+    End Sub
 
     ''' <summary>A fresh project; character 1's event 1 (used) holds the labels A and B.</summary>
     Private Function NewProject() As MainForm
@@ -52,53 +63,43 @@ Public Class BuildTests
         Dim f As MainForm = NewProject()
         Dim pics As String = NewTempDir()
         Dim out As String = NewTempDir()
-        Dim oldMessage = f.MessageFunc
         PutStandIn()
-        Try
-            f.ps.TittleText = "じゃんけん大会"
-            f.ps.TittleImg = MakePicture(pics, "title.png", Color.Red)
-            f.ps.MainImg(0) = MakePicture(pics, "main.png", Color.Blue)
-            f.ps.EventScript1(0) = "<label A>$$【グラフィック表示】//" & MakePicture(pics, "ev.png", Color.Green) & "$$</label A>$$"
-            ' A file left by an earlier build goes.
-            MakePicture(Path.Combine(out, "Data", "Img"), "old.png", Color.Black)
-            Dim shown As List(Of String) = Answer(f, out, DialogResult.OK)
-            Click(f, "ビルド開始UToolStripMenuItem_Click")
+        f.ps.TittleText = "じゃんけん大会"
+        f.ps.TittleImg = MakePicture(pics, "title.png", Color.Red)
+        f.ps.MainImg(0) = MakePicture(pics, "main.png", Color.Blue)
+        f.ps.EventScript1(0) = "<label A>$$【グラフィック表示】//" & MakePicture(pics, "ev.png", Color.Green) & "$$</label A>$$"
+        ' A file left by an earlier build goes.
+        MakePicture(Path.Combine(out, "Data", "Img"), "old.png", Color.Black)
+        Dim shown As List(Of String) = Answer(f, out, DialogResult.OK)
+        Click(f, "ビルド開始UToolStripMenuItem_Click")
 
-            Assert.Equal({"ビルドが完了しました"}, shown)
-            Assert.True(IO.File.Exists(Path.Combine(out, "Mjlite.exe")))
-            Dim data As String = Path.Combine(out, "Data")
-            Dim settings As String = DecryptText(f, Path.Combine(data, "GameSetting.dat"))
-            Assert.Contains("tittle_txt;じゃんけん大会", settings)
-            Assert.Contains("tittle_img;title", settings)
-            Assert.Contains("starting_img;main", settings)
-            Assert.Contains("event1;2", settings)
-            Assert.Contains("<event #e_event1>", DecryptText(f, Path.Combine(data, "EventScript.dat")))
-            Assert.Contains("<MsgSpeed>50</MsgSpeed>", DecryptText(f, Path.Combine(data, "UserSetting.dat")))
-            For Each name As String In {"title.png", "main.png", "ev.png"}
-                Assert.Equal(IO.File.ReadAllBytes(Path.Combine(pics, name)), Decrypt(f, Path.Combine(data, "Img", name)))
-            Next
-            Assert.Equal({"ev.png", "main.png", "title.png"}, Directory.GetFiles(Path.Combine(data, "Img")).Select(Function(p) Path.GetFileName(p)).OrderBy(Function(n) n))
-            Assert.False(Directory.Exists(Path.Combine(data, "Voice")))
-        Finally
-            f.MessageFunc = oldMessage
-        End Try
+        Assert.Equal({"ビルドが完了しました"}, shown)
+        Assert.True(IO.File.Exists(Path.Combine(out, "Mjlite.exe")))
+        Dim data As String = Path.Combine(out, "Data")
+        Dim settings As String = DecryptText(f, Path.Combine(data, "GameSetting.dat"))
+        Assert.Contains("tittle_txt;じゃんけん大会", settings)
+        Assert.Contains("tittle_img;title", settings)
+        Assert.Contains("starting_img;main", settings)
+        Assert.Contains("event1;2", settings)
+        Assert.Contains("<event #e_event1>", DecryptText(f, Path.Combine(data, "EventScript.dat")))
+        Assert.Contains("<MsgSpeed>50</MsgSpeed>", DecryptText(f, Path.Combine(data, "UserSetting.dat")))
+        For Each name As String In {"title.png", "main.png", "ev.png"}
+            Assert.Equal(IO.File.ReadAllBytes(Path.Combine(pics, name)), Decrypt(f, Path.Combine(data, "Img", name)))
+        Next
+        Assert.Equal({"ev.png", "main.png", "title.png"}, Directory.GetFiles(Path.Combine(data, "Img")).Select(Function(p) Path.GetFileName(p)).OrderBy(Function(n) n))
+        Assert.False(Directory.Exists(Path.Combine(data, "Voice")))
     End Sub
 
     <Fact>
     Public Sub BrokenRouteIsReportedAndTheUserMayStop()
         Dim f As MainForm = NewProject()
         Dim out As String = NewTempDir()
-        Dim oldMessage = f.MessageFunc
-        Try
-            f.ps.RouteSetting(0)(1) = "<イベント1\A :C>,<>"
-            Dim shown As List(Of String) = Answer(f, out, DialogResult.No)
-            CallPrivate(f, "Build")
-            Assert.Single(shown)
-            Assert.StartsWith("キャラ1のイベント1：分岐先のラベル（C）がありません", shown(0))
-            Assert.Empty(Directory.GetFileSystemEntries(out))
-        Finally
-            f.MessageFunc = oldMessage
-        End Try
+        f.ps.RouteSetting(0)(1) = "<イベント1\A :C>,<>"
+        Dim shown As List(Of String) = Answer(f, out, DialogResult.No)
+        CallPrivate(f, "Build")
+        Assert.Single(shown)
+        Assert.StartsWith("キャラ1のイベント1：分岐先のラベル（C）がありません", shown(0))
+        Assert.Empty(Directory.GetFileSystemEntries(out))
     End Sub
 
     Private Function Check(ByVal f As MainForm) As String
