@@ -559,8 +559,6 @@ Partial Public Class MainForm
             MoreBGMTxt(i).Text = GetFileName(ps.MoreBGM(i), True)
             MC_CtrlEnabledSetting(i)
             MsgWndPic(i).BackColor = Color.FromArgb(ps.MC_MsgWndBGColorA, ps.MC_MsgWndBGColorR, ps.MC_MsgWndBGColorG, ps.MC_MsgWndBGColorB)
-            'メイン画像は表示と同じ大きさで読み込む(デザイナの30x30ではぼやける)
-            TempMainPic(i).Size = MainPic(i).Size
         Next
         MC_FaceVisibleSetting()
         '--- 固定台詞 ---
