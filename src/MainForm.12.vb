@@ -221,6 +221,37 @@ Partial Public Class MainForm
         '--- タイトル画面・ゲームオーバー画面・スタッフロール ---
         '--- ゲーム画面 ---
         '--- 固定台詞 ---
+        For i As Integer = 0 To 2
+            AddHandler StartingMsgTxt(i).TextChanged, AddressOf StartingMsgTxt_TextChanged
+            AddHandler JankenMsg2Txt(i).TextChanged, AddressOf JankenMsg2Txt_TextChanged
+            AddHandler JankenMsg3Txt(i).TextChanged, AddressOf JankenMsg3Txt_TextChanged
+            AddHandler PW_MsgTxt(i).TextChanged, AddressOf PW_MsgTxt_TextChanged
+            AddHandler CW_MsgTxt(i).TextChanged, AddressOf CW_MsgTxt_TextChanged
+            AddHandler DrawMsgTxt(i).TextChanged, AddressOf DrawMsgTxt_TextChanged
+            AddHandler TimeOverMsgTxt(i).TextChanged, AddressOf TimeOverMsgTxt_TextChanged
+            AddHandler PW_NextMsgTxt(i).TextChanged, AddressOf PW_NextMsgTxt_TextChanged
+            AddHandler CW_NextMsgTxt(i).TextChanged, AddressOf CW_NextMsgTxt_TextChanged
+            AddHandler TurnsMsg1Txt(i).TextChanged, AddressOf TurnsMsg1Txt_TextChanged
+            AddHandler TurnsMsg2Txt(i).TextChanged, AddressOf TurnsMsg2Txt_TextChanged
+            AddHandler LaterMsg1Txt(i).TextChanged, AddressOf LaterMsg1Txt_TextChanged
+            AddHandler LaterMsg2Txt(i).TextChanged, AddressOf LaterMsg2Txt_TextChanged
+            AddHandler LaterMsg3Txt(i).TextChanged, AddressOf LaterMsg3Txt_TextChanged
+            AddHandler LaterMsg4Txt(i).TextChanged, AddressOf LaterMsg4Txt_TextChanged
+            AddHandler MoreYesMsgTxt(i).TextChanged, AddressOf MoreYesMsgTxt_TextChanged
+            AddHandler MoreNoMsgTxt(i).TextChanged, AddressOf MoreNoMsgTxt_TextChanged
+            AddHandler JankenMsg1List(i).SelectedIndexChanged, AddressOf JankenMsg1List_SelectedIndexChanged
+            AddHandler MoreEventMsgList(i).SelectedIndexChanged, AddressOf MoreEventMsgList_SelectedIndexChanged
+            AddHandler PageInsBtn1(i).Click, AddressOf PageInsBtn1_Click
+            AddHandler PageEditBtn1(i).Click, AddressOf PageEditBtn1_Click
+            AddHandler PageDelBtn1(i).Click, AddressOf PageDelBtn1_Click
+            AddHandler PageUpBtn1(i).Click, AddressOf PageUpBtn1_Click
+            AddHandler PageDownBtn1(i).Click, AddressOf PageDownBtn1_Click
+            AddHandler PageInsBtn2(i).Click, AddressOf PageInsBtn2_Click
+            AddHandler PageEditBtn2(i).Click, AddressOf PageEditBtn2_Click
+            AddHandler PageDelBtn2(i).Click, AddressOf PageDelBtn2_Click
+            AddHandler PageUpBtn2(i).Click, AddressOf PageUpBtn2_Click
+            AddHandler PageDownBtn2(i).Click, AddressOf PageDownBtn2_Click
+        Next
         '--- イベント作成 ---
         '--- キャラ選択・音声 ---
     End Sub
@@ -321,6 +352,28 @@ Partial Public Class MainForm
         '--- タイトル画面・ゲームオーバー画面・スタッフロール ---
         '--- ゲーム画面 ---
         '--- 固定台詞 ---
+        For i As Integer = 0 To 2
+            StartingMsgTxt(i).Text = ps.StartingMsg(i)
+            JankenMsg2Txt(i).Text = ps.JankenMsg2(i)
+            JankenMsg3Txt(i).Text = ps.JankenMsg3(i)
+            PW_MsgTxt(i).Text = ps.PW_Msg(i)
+            CW_MsgTxt(i).Text = ps.CW_Msg(i)
+            DrawMsgTxt(i).Text = ps.DrawMsg(i)
+            TimeOverMsgTxt(i).Text = ps.TimeOverMsg(i)
+            PW_NextMsgTxt(i).Text = ps.PW_NextMsg(i)
+            CW_NextMsgTxt(i).Text = ps.CW_NextMsg(i)
+            TurnsMsg1Txt(i).Text = ps.TurnsMsg1(i)
+            TurnsMsg2Txt(i).Text = ps.TurnsMsg2(i)
+            LaterMsg1Txt(i).Text = ps.LaterMsg1(i)
+            LaterMsg2Txt(i).Text = ps.LaterMsg2(i)
+            LaterMsg3Txt(i).Text = ps.LaterMsg3(i)
+            LaterMsg4Txt(i).Text = ps.LaterMsg4(i)
+            MoreYesMsgTxt(i).Text = ps.MoreYesMsg(i)
+            MoreNoMsgTxt(i).Text = ps.MoreNoMsg(i)
+            PageSetting(JankenMsg1List(i), ps.JankenMsg1(i))
+            PageSetting(MoreEventMsgList(i), ps.MoreEventMsg(i))
+            PageBtnEnabledSetting(i)
+        Next
         '--- イベント作成 ---
         '--- キャラ選択・音声 ---
         'プレビュー用の画像
