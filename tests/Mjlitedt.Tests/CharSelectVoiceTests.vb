@@ -5,14 +5,6 @@
 ''' </summary>
 Public Class CharSelectVoiceTests
 
-    'A new project shown in the controls, as the start leaves it.
-    Private Function NewProject() As MainForm
-        Dim f As MainForm = StartMainForm()
-        CallPrivate(f, "ProjectDataResetting")
-        CallPrivate(f, "InterfaceSetting")
-        Return f
-    End Function
-
     Private Function Pixel(ByVal p As PictureBox, ByVal x As Integer, ByVal y As Integer) As Color
         Return CType(p.Image, Bitmap).GetPixel(x, y)
     End Function

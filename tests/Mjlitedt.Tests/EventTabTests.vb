@@ -44,15 +44,6 @@ Public Class EventTabTests
         End Using
     End Function
 
-    ''' <summary>A new project again (so closing asks nothing) and the real dialogs back.</summary>
-    Private Sub Reset(ByVal f As MainForm)
-        CallPrivate(f, "ProjectDataResetting")
-        CallPrivate(f, "InterfaceSetting")
-        f.ShowFormFunc = Function(frm) frm.ShowDialog()
-        f.InputBoxFunc = Function(p, d) InputBox(p, "", d)
-        f.ShowDialogFunc = Function(d) d.ShowDialog()
-    End Sub
-
     <Fact>
     Public Sub EventWithLabelsChoiceRouteAndPreview()
         Dim f As MainForm = StartMainForm()
@@ -129,7 +120,7 @@ Public Class EventTabTests
             Dim setting As String = Written(f, "BuildGameSetting", {GetType(Short)}, {CShort(0)})
             Assert.Contains("route_setting;event1//<>$$event2//<event1\yes :good>,<>$$ending//<>$$gameover//<>$$" & Environment.NewLine, setting)
         Finally
-            Reset(f)
+            NewProject()
         End Try
     End Sub
 
@@ -182,7 +173,7 @@ Public Class EventTabTests
             Assert.Equal("", f.ps.OpeningScript(0))
             Assert.False(f.EventPrevBtn(0).Enabled)
         Finally
-            Reset(f)
+            NewProject()
         End Try
     End Sub
 
@@ -222,7 +213,7 @@ Public Class EventTabTests
                           "set_pw_msg;""勝った"":Nothing", "select;<""右"":s>,<""左"":s>", "exit;", "</label s>", "</event #e_opening>", ""},
                          lines.Split({Environment.NewLine}, StringSplitOptions.None).Take(11).ToArray())
         Finally
-            Reset(f)
+            NewProject()
         End Try
     End Sub
 

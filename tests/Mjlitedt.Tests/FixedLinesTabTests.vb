@@ -9,17 +9,12 @@ Public Class FixedLinesTabTests
     ''' Leaves a fresh project, as at the start, so that a later close asks nothing.
     ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        Dim f As MainForm = StartMainForm()
-        CallPrivate(f, "ProjectDataResetting")
-        CallPrivate(f, "InterfaceSetting")
-        Assert.Equal(GetPrivate(f, "DefaultData"), CallPrivate(f, "GetProjectData"))
+        TestSupport.NewProject()
     End Sub
 
     ''' <summary>A fresh project on the started MainForm, with the input dialog answered in order.</summary>
     Private Shared Function NewProject(ParamArray answers() As String) As MainForm
-        Dim f As MainForm = StartMainForm()
-        CallPrivate(f, "ProjectDataResetting")
-        CallPrivate(f, "InterfaceSetting")
+        Dim f As MainForm = TestSupport.NewProject()
         Dim q As New Queue(Of String)(answers)
         f.InputBoxFunc = Function(Prompt, DefaultText) q.Dequeue()
         Return f

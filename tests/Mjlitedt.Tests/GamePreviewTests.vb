@@ -33,13 +33,6 @@ Public Class GamePreviewTests
         CallPrivate(f, "InterfaceSetting")
     End Sub
 
-    ''' <summary>Back to a new project, so that closing the editor asks nothing.</summary>
-    Private Shared Sub ResetProject(ByVal f As MainForm)
-        f.ShowFormFunc = Function(frm) frm.ShowDialog()
-        CallPrivate(f, "ProjectDataResetting")
-        CallPrivate(f, "InterfaceSetting")
-    End Sub
-
     <Fact>
     Public Sub PrevButtonOpensPreviewAndPlaysARound()
         Dim f As MainForm = StartMainForm()
@@ -82,7 +75,7 @@ Public Class GamePreviewTests
             Click(f, "GamePrevBtn_Click", f.MC1_PrevBtn)
             Assert.True(opened)
         Finally
-            ResetProject(f)
+            NewProject()
         End Try
     End Sub
 
@@ -102,7 +95,7 @@ Public Class GamePreviewTests
             Next
             Assert.Equal(New Short() {0, 1, 2}, chars.ToArray())
         Finally
-            ResetProject(f)
+            NewProject()
         End Try
     End Sub
 

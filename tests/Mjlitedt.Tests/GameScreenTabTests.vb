@@ -26,14 +26,6 @@ Public Class GameScreenTabTests
         Return f
     End Function
 
-    ''' <summary>Back to a new project, so that closing asks nothing.</summary>
-    Private Shared Sub ResetProject(ByVal f As MainForm)
-        f.ShowDialogFunc = Function(d) d.ShowDialog()
-        CallPrivate(f, "ProjectDataResetting")
-        CallPrivate(f, "InterfaceSetting")
-        f.DesignTab.SelectedIndex = 0
-    End Sub
-
     <Fact>
     Public Sub SetCharacter1AndCommonDesignShowAndComeBack()
         Dim dir As String = NewTempDir()
@@ -90,7 +82,7 @@ Public Class GameScreenTabTests
             ' Saved and opened again: InterfaceSetting writes it all back.
             Dim prj As String = Path.Combine(dir, "game.prj")
             XmlSerialize.P_Serialize(prj, f.ps)
-            ResetProject(f)
+            NewProject()
             Assert.Equal("Nothing", f.MainImgTxt(0).Text)
             Assert.Equal(0, f.Event1Cmb(0).SelectedIndex)
             XmlSerialize.P_DeSerialize(prj, f.ps)
@@ -106,7 +98,7 @@ Public Class GameScreenTabTests
             Assert.True(f.MC_ShadowOptCheck.Checked)
             Assert.Equal({4S, 1S, -1S}, {f.ps.Event1(0), f.ps.Event6(0), f.ps.Event2(0)})
         Finally
-            ResetProject(f)
+            NewProject()
         End Try
     End Sub
 
@@ -136,7 +128,7 @@ Public Class GameScreenTabTests
             Assert.True(f.FaceImgSetBtn(0).Enabled And f.FacePic(0).Visible)
             Assert.Equal(w, f.MsgWndPic(0).Width)
         Finally
-            ResetProject(f)
+            NewProject()
         End Try
     End Sub
 
@@ -182,7 +174,7 @@ Public Class GameScreenTabTests
             Assert.True(f.P_LifeCountPic(0).Visible)
             Assert.False(f.P_OptCheck(0).Enabled Or f.P_LifePic0(0).Visible)
         Finally
-            ResetProject(f)
+            NewProject()
         End Try
     End Sub
 
@@ -200,7 +192,7 @@ Public Class GameScreenTabTests
             Assert.Equal(150, f.ps.StandImgWidth)
             Assert.Equal(150D, f.StandImgWidthTxt.Value)
         Finally
-            ResetProject(f)
+            NewProject()
         End Try
     End Sub
 

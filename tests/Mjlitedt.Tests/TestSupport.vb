@@ -35,6 +35,21 @@ Public Module TestSupport
         Return StartMainForm()
     End Function
 
+    ''' <summary>
+    ''' A new project shown in every control and counted as saved, as after 新規作成, with the real
+    ''' dialogs back, so that later tests start alike and a close asks nothing.
+    ''' </summary>
+    Public Function NewProject() As MainForm
+        Dim f As MainForm = StartMainForm()
+        f.ShowDialogFunc = Function(d) d.ShowDialog()
+        f.ShowFormFunc = Function(frm) frm.ShowDialog()
+        f.InputBoxFunc = Function(p, d) InputBox(p, "", d)
+        CallPrivate(f, "ProjectDataResetting")
+        CallPrivate(f, "InterfaceSetting")
+        f.GetType().GetField("DefaultData", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, CallPrivate(f, "GetProjectData"))
+        Return f
+    End Function
+
     ''' <summary>Calls a non-public member of the form (a handler or a helper) by name.</summary>
     Public Function CallPrivate(ByVal target As Object, ByVal name As String, ParamArray args() As Object) As Object
         Dim m As MethodInfo = target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)

@@ -8,17 +8,8 @@ Public Class TitleTabTests
 
     'After each test the project counts as saved, so that closing the form asks nothing.
     Public Sub Dispose() Implements IDisposable.Dispose
-        Dim f As MainForm = StartMainForm()
-        GetType(MainForm).GetField("DefaultData", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(f, CallPrivate(f, "GetProjectData"))
+        TestSupport.NewProject()
     End Sub
-
-    'A new project shown in the controls, as after 新規作成.
-    Private Function NewProject() As MainForm
-        Dim f As MainForm = StartMainForm()
-        CallPrivate(f, "ProjectDataResetting")
-        CallPrivate(f, "InterfaceSetting")
-        Return f
-    End Function
 
     'The project saved to a .prj, a new one started, and the file opened again.
     Private Sub SaveAndOpen(ByVal f As MainForm)
