@@ -64,7 +64,7 @@ Partial Public Class MainForm
     End Sub
     Private Sub PageInsBtn1_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim i As Integer = CharIndexOf(PageInsBtn1, sender)
-        PageInsert(JankenMsg1List(i))
+        PageInsert(JankenMsg1List(i), ps.JankenVoice1(i))
         ps.JankenMsg1(i) = JoinPages(JankenMsg1List(i))
         PageBtnEnabledSetting(i)
     End Sub
@@ -75,19 +75,19 @@ Partial Public Class MainForm
     End Sub
     Private Sub PageDelBtn1_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim i As Integer = CharIndexOf(PageDelBtn1, sender)
-        PageDelete(JankenMsg1List(i))
+        PageDelete(JankenMsg1List(i), ps.JankenVoice1(i))
         ps.JankenMsg1(i) = JoinPages(JankenMsg1List(i))
         PageBtnEnabledSetting(i)
     End Sub
     Private Sub PageUpBtn1_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim i As Integer = CharIndexOf(PageUpBtn1, sender)
-        PageMove(JankenMsg1List(i), -1)
+        PageMove(JankenMsg1List(i), ps.JankenVoice1(i), -1)
         ps.JankenMsg1(i) = JoinPages(JankenMsg1List(i))
         PageBtnEnabledSetting(i)
     End Sub
     Private Sub PageDownBtn1_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim i As Integer = CharIndexOf(PageDownBtn1, sender)
-        PageMove(JankenMsg1List(i), 1)
+        PageMove(JankenMsg1List(i), ps.JankenVoice1(i), 1)
         ps.JankenMsg1(i) = JoinPages(JankenMsg1List(i))
         PageBtnEnabledSetting(i)
     End Sub
@@ -97,7 +97,7 @@ Partial Public Class MainForm
     End Sub
     Private Sub PageInsBtn2_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim i As Integer = CharIndexOf(PageInsBtn2, sender)
-        PageInsert(MoreEventMsgList(i))
+        PageInsert(MoreEventMsgList(i), ps.MoreEventVoice(i))
         ps.MoreEventMsg(i) = JoinPages(MoreEventMsgList(i))
         PageBtnEnabledSetting(i)
     End Sub
@@ -108,19 +108,19 @@ Partial Public Class MainForm
     End Sub
     Private Sub PageDelBtn2_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim i As Integer = CharIndexOf(PageDelBtn2, sender)
-        PageDelete(MoreEventMsgList(i))
+        PageDelete(MoreEventMsgList(i), ps.MoreEventVoice(i))
         ps.MoreEventMsg(i) = JoinPages(MoreEventMsgList(i))
         PageBtnEnabledSetting(i)
     End Sub
     Private Sub PageUpBtn2_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim i As Integer = CharIndexOf(PageUpBtn2, sender)
-        PageMove(MoreEventMsgList(i), -1)
+        PageMove(MoreEventMsgList(i), ps.MoreEventVoice(i), -1)
         ps.MoreEventMsg(i) = JoinPages(MoreEventMsgList(i))
         PageBtnEnabledSetting(i)
     End Sub
     Private Sub PageDownBtn2_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim i As Integer = CharIndexOf(PageDownBtn2, sender)
-        PageMove(MoreEventMsgList(i), 1)
+        PageMove(MoreEventMsgList(i), ps.MoreEventVoice(i), 1)
         ps.MoreEventMsg(i) = JoinPages(MoreEventMsgList(i))
         PageBtnEnabledSetting(i)
     End Sub
@@ -143,15 +143,34 @@ Partial Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Inserts a typed page before the selected one, which stays selected, or at the end when
-    ''' none is selected, so pages typed one after another keep their order. A cancelled input
-    ''' ("") inserts nothing.
+    ''' The voices of the pages, one a page ("Nothing" where none is set); Voice holds them joined
+    ''' by "&lt;p&gt;". The page buttons change them with their pages, so each page keeps its voice.
     ''' </summary>
-    Private Sub PageInsert(ByVal List As ListBox)
+    Private Function PageVoices(ByVal Voice As String, ByVal Count As Integer) As List(Of String)
+        Dim v As List(Of String) = Split(Voice, "<p>").Take(Count).ToList()
+        Do While v.Count < Count
+            v.Add("Nothing")
+        Loop
+        Return v
+    End Function
+
+    Private Function JoinVoices(ByVal v As List(Of String)) As String
+        Return If(v.Count = 0, "Nothing", String.Join("<p>", v))
+    End Function
+
+    ''' <summary>
+    ''' Inserts a typed page, with no voice, before the selected one, which stays selected, or at
+    ''' the end when none is selected, so pages typed one after another keep their order. A
+    ''' cancelled input ("") inserts nothing.
+    ''' </summary>
+    Private Sub PageInsert(ByVal List As ListBox, ByRef Voice As String)
         Dim s As String = InputBoxFunc("挿入するページの台詞を入力してください。", "")
         If s = "" Then Exit Sub
+        Dim v As List(Of String) = PageVoices(Voice, List.Items.Count)
         Dim Index As Integer = List.SelectedIndex
         List.Items.Insert(If(Index > -1, Index, List.Items.Count), s)
+        v.Insert(If(Index > -1, Index, v.Count), "Nothing")
+        Voice = JoinVoices(v)
         List.SelectedIndex = If(Index > -1, Index + 1, -1)
     End Sub
 
@@ -165,17 +184,23 @@ Partial Public Class MainForm
         List.SelectedIndex = Index
     End Sub
 
-    '選択中のページを削除する(削除後は選択なし)
-    Private Sub PageDelete(ByVal List As ListBox)
+    '選択中のページをその声と共に削除する(削除後は選択なし)
+    Private Sub PageDelete(ByVal List As ListBox, ByRef Voice As String)
         If List.SelectedIndex < 0 Then Exit Sub
+        Dim v As List(Of String) = PageVoices(Voice, List.Items.Count)
+        v.RemoveAt(List.SelectedIndex)
+        Voice = JoinVoices(v)
         List.Items.RemoveAt(List.SelectedIndex)
         List.SelectedIndex = -1
     End Sub
 
-    '選択中のページを上(-1)か下(1)へ移動する(先頭・末尾を越える移動はしない)
-    Private Sub PageMove(ByVal List As ListBox, ByVal Delta As Integer)
+    '選択中のページをその声と共に上(-1)か下(1)へ移動する(先頭・末尾を越える移動はしない)
+    Private Sub PageMove(ByVal List As ListBox, ByRef Voice As String, ByVal Delta As Integer)
         Dim Index As Integer = List.SelectedIndex
         If Index < 0 OrElse Index + Delta < 0 OrElse Index + Delta >= List.Items.Count Then Exit Sub
+        Dim v As List(Of String) = PageVoices(Voice, List.Items.Count)
+        v.Reverse(Math.Min(Index, Index + Delta), 2)
+        Voice = JoinVoices(v)
         Dim s As Object = List.Items(Index)
         List.Items.RemoveAt(Index)
         List.Items.Insert(Index + Delta, s)

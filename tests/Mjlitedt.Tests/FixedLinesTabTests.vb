@@ -67,6 +67,8 @@ Public Class FixedLinesTabTests
         Using g As New GamePrevForm(0, f.ps)
             CallPrivate(g, "GamePrevForm_Load", g, EventArgs.Empty)
             Assert.Equal({"最初は", "グー"}, CType(GetPrivate(g, "JankenMsg1"), String()))
+            ' One voice a page, as the preview reads them page by page.
+            Assert.Equal({"Nothing", "Nothing"}, CType(GetPrivate(g, "JankenVoice1"), String()))
             Assert.Equal({"もう一回", "勝負だ"}, CType(GetPrivate(g, "MoreMsg"), String()))
         End Using
     End Sub
@@ -120,8 +122,9 @@ Public Class FixedLinesTabTests
 
     <Fact>
     Public Sub PagesMoveAndButtonsAtBothEnds()
-        Dim f As MainForm = NewProject()
+        Dim f As MainForm = NewProject("N")
         f.ps.MoreEventMsg(0) = "A<p>B<p>C"
+        f.ps.MoreEventVoice(0) = "a.wav<p>b.wav<p>c.wav"
         CallPrivate(f, "InterfaceSetting")
         Dim List As ListBox = f.WC1_MoreEventMsgList
         Assert.Equal({"A", "B", "C"}, Pages(List))
@@ -149,6 +152,15 @@ Public Class FixedLinesTabTests
         Assert.False(f.WC1_PageUpBtn2.Enabled Or f.WC1_PageDownBtn2.Enabled)
         Click(f, "PageDownBtn2_Click", f.WC1_PageDownBtn2)
         Assert.Equal("B<p>C<p>A", f.ps.MoreEventMsg(0))
+        ' Each page keeps its voice through the moves, an insert before it and a delete.
+        Assert.Equal("b.wav<p>c.wav<p>a.wav", f.ps.MoreEventVoice(0))
+        List.SelectedIndex = 1
+        Click(f, "PageInsBtn2_Click", f.WC1_PageInsBtn2)
+        Assert.Equal("B<p>N<p>C<p>A", f.ps.MoreEventMsg(0))
+        Assert.Equal("b.wav<p>Nothing<p>c.wav<p>a.wav", f.ps.MoreEventVoice(0))
+        List.SelectedIndex = 0
+        Click(f, "PageDelBtn2_Click", f.WC1_PageDelBtn2)
+        Assert.Equal("Nothing<p>c.wav<p>a.wav", f.ps.MoreEventVoice(0))
     End Sub
 
 End Class
