@@ -126,13 +126,13 @@ Partial Public Class MainForm
 #Region "プレビュー描画"
     ''' <summary>
     ''' Writes the life count into p: the player's count after its sign, the computer's before it,
-    ''' right-aligned, in the life font style (0 bold, 1 bold italic).
+    ''' right-aligned, in the life font style (a FontStyle, as the game preview reads it).
     ''' </summary>
     Private Sub DrawLifeCount(ByVal p As PictureBox, ByVal s As String)
         p.Refresh()
         p.Image = New Bitmap(Math.Max(p.Width, 1), Math.Max(p.Height, 1))
         Dim g As Graphics = Graphics.FromImage(p.Image)
-        Dim fnt As New Font(_FontFamily, _FontSize, If(ps.LifeFontStyle = 1, FontStyle.Bold Or FontStyle.Italic, FontStyle.Bold))
+        Dim fnt As New Font(_FontFamily, _FontSize, CType(ps.LifeFontStyle, FontStyle))
         Dim DeltaX As Integer = 0
         If p.Name.IndexOf("CLifeCountPic") > -1 Then
             DeltaX = Math.Max(p.Width - TextRenderer.MeasureText(g, s, fnt, New Size, TextFormatFlags.NoPrefix).Width, 0)
@@ -424,7 +424,7 @@ Partial Public Class MainForm
             .MC_FontColorA = 255 : .MC_FontColorR = 255 : .MC_FontColorG = 255 : .MC_FontColorB = 255
             .MC_ShadowColorA = 255 : .MC_ShadowColorR = 0 : .MC_ShadowColorG = 0 : .MC_ShadowColorB = 0
             .MC_RectColorA = 255 : .MC_RectColorR = 0 : .MC_RectColorG = 0 : .MC_RectColorB = 255
-            .LifeOpt = 0 : .LifeImgSize = 3 : .LifeFontStyle = 0
+            .LifeOpt = 0 : .LifeImgSize = 3 : .LifeFontStyle = FontStyle.Bold
             .StandImgWidth = 200 : .StandImgHeight = 300
             .ChoiceSE = "Nothing" : .ClickSE = "Nothing"
             For i As Integer = 0 To 2
@@ -527,7 +527,7 @@ Partial Public Class MainForm
         MC_ShadowOptCheck.Checked = ps.MC_ShadowOpt
         MC_RectColorLabel.BackColor = Color.FromArgb(ps.MC_RectColorA, ps.MC_RectColorR, ps.MC_RectColorG, ps.MC_RectColorB)
         LifeOptCmb.SelectedIndex = ps.LifeOpt
-        LifeFontStyleCmb.SelectedIndex = ps.LifeFontStyle
+        LifeFontStyleCmb.SelectedIndex = If(ps.LifeFontStyle = (FontStyle.Bold Or FontStyle.Italic), 1, 0)
         LifeImgSizeControl.Value = ps.LifeImgSize
         StandImgWidthTxt.Value = ps.StandImgWidth
         StandImgHeightTxt.Value = ps.StandImgHeight

@@ -123,9 +123,9 @@ Partial Public Class MainForm
         Next
         If IfSettingFlag = False Then LifeCtrlResetting()
     End Sub
-    'ライフ数の文字スタイル(0:太字 1:太字＋斜体)
+    'ライフ数の文字スタイル(FontStyleの値で持つ。0番目:太字 1番目:太字＋斜体)
     Private Sub LifeFontStyleCmb_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles LifeFontStyleCmb.SelectedIndexChanged
-        ps.LifeFontStyle = LifeFontStyleCmb.SelectedIndex
+        ps.LifeFontStyle = If(LifeFontStyleCmb.SelectedIndex = 1, FontStyle.Bold Or FontStyle.Italic, FontStyle.Bold)
         If IfSettingFlag = False Then LifeCtrlResetting()
     End Sub
     'ライフのイメージサイズ(0～3、EventConnectSettingで接続)

@@ -169,6 +169,11 @@ Public Class GameScreenTabTests
             Assert.Equal(0S, f.ps.LifeImgSize)
             Assert.Equal({18, 12, 9, 31}, {f.P_LifePic0(0).Width, f.P_LifePic0(0).Left, f.P_LifePic0(0).Top, f.P_LifePic1(0).Top})
             Assert.Equal(f.C_LifePic(0).Right, f.C_LifePic0(0).Right)
+            ' The count's style is kept as the FontStyle the game preview reads.
+            f.LifeFontStyleCmb.SelectedIndex = 1
+            Assert.Equal(CShort(FontStyle.Bold Or FontStyle.Italic), f.ps.LifeFontStyle)
+            CallPrivate(f, "InterfaceSetting")
+            Assert.Equal(1, f.LifeFontStyleCmb.SelectedIndex)
             ' Back to option 0: the own-image option goes off with it.
             f.LifeOptCmb.SelectedIndex = 0
             Assert.True(f.P_LifeCountPic(0).Visible)
