@@ -181,6 +181,7 @@ Public Class GamePrevForm
                 ms.BGM_Stop()
                 ms.SE_Stop()
                 ms.Voice_Stop()
+                md_MsgWnd.DrawMsgTimer.Enabled = False
                 ' Only late-choice mode runs these timers on its own; they are stopped so they no
                 ' longer tick once the preview is quit.
                 If JankenMode = 2 Then
