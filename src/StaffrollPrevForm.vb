@@ -13,7 +13,7 @@ Public Class StaffrollPrevForm
     Friend Const PageTicks As Integer = 100
 
     Private WithEvents ScrollTimer As New Timer With {.Interval = 30}
-    Private WithEvents BgPic As New PictureBox With {.Dock = DockStyle.Fill}
+    Private WithEvents BgPic As New PictureBox With {.Dock = DockStyle.Fill, .SizeMode = PictureBoxSizeMode.StretchImage}
     Friend Pages() As String
     Friend Mode As Short
     Friend Tick As Integer

@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Xml
 Imports System.Xml.Serialization
 
 ''' <summary>
@@ -29,8 +30,11 @@ Public Class XmlSerialize
 
     Private Shared Sub Serialize(ByVal FilePath As String, ByVal Obj As Object, ByVal t As Type)
         Using sw As New StreamWriter(FilePath, False, New System.Text.UTF8Encoding(False))
-            Dim xs As New XmlSerializer(t)
-            xs.Serialize(sw, Obj)
+            'CRは文字参照で書く(そのままでは読むときにLFだけになる)
+            Using xw As XmlWriter = XmlWriter.Create(sw, New XmlWriterSettings With {.Indent = True, .NewLineHandling = NewLineHandling.Entitize})
+                Dim xs As New XmlSerializer(t)
+                xs.Serialize(xw, Obj)
+            End Using
         End Using
     End Sub
 

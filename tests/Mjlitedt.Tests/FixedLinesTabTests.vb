@@ -46,7 +46,8 @@ Public Class FixedLinesTabTests
         Assert.Equal("最初は<p>グー", f.ps.JankenMsg1(0))
         Assert.Equal("もう一回<p>勝負だ", f.ps.MoreEventMsg(0))
 
-        ' Saved and opened again: the tab shows it all.
+        ' Saved and opened again: the tab shows it all, line breaks as typed.
+        f.WC1_MoreYesMsgTxt.Text = "そうこなくちゃ" & vbCrLf & "いくよ"
         Dim prj As String = Path.Combine(NewTempDir(), "fixed.prj")
         XmlSerialize.P_Serialize(prj, f.ps)
         CallPrivate(f, "ProjectDataResetting")
@@ -58,6 +59,7 @@ Public Class FixedLinesTabTests
         Assert.Equal({"もう一回", "勝負だ"}, Pages(f.WC1_MoreEventMsgList))
         Assert.Equal("StartingMsgの台詞", f.WC1_StartingMsgTxt.Text)
         Assert.Equal("三人目", f.WC3_PWMsgTxt.Text)
+        Assert.Equal("そうこなくちゃ" & vbCrLf & "いくよ", f.WC1_MoreYesMsgTxt.Text)
         Assert.False(f.WC1_PageEditBtn1.Enabled)
 
         ' The game preview reads the pages back one by one (its Load only: a shown preview types
