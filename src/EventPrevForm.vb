@@ -36,6 +36,7 @@ Public Class EventPrevForm
     Dim BlinkCount As Short
     Dim Blink As Boolean
     Dim MC_RectColor As Color
+    Dim SelectRectImage As Image
     '//*** メンバー変数宣言ここまで ***//
     Public Sub New(ByVal _CharIndex As Short, ByVal _ExeLabelName As String, ByVal _ps As ProjectSetting)
         ' この呼び出しは、Windows フォーム デザイナで必要です。
@@ -197,7 +198,7 @@ Public Class EventPrevForm
         ms = New MciSound(ps)
 
         '//*** エラーチェック ***//
-        Dim LabelNameError As Boolean = False
+        Dim LabelNameError As Boolean = (ExeEventScript.Items.Count = 0)
         For i As Integer = 0 To ExeEventScript.Items.Count - 1
             If "<label " & ExeLabelName & ">" = CStr(ExeEventScript.Items(i)) Then
                 LinePointer = i + 1
@@ -542,13 +543,18 @@ Public Class EventPrevForm
     Private Sub DrawSelectStrRect()
         With MsgWndPic
             .Refresh()
+            Dim OldImage As Image = .Image
             .Image = New Bitmap(.Size.Width, .Size.Height)
+            If OldImage IsNot Nothing AndAlso OldImage Is SelectRectImage Then OldImage.Dispose()
+            SelectRectImage = .Image
             Dim g As Graphics = Graphics.FromImage(.Image)
             ' Each redraw starts from the frame image, which erases the previous highlight.
             g.DrawImage(MainForm.MC_FramePic.Image, 0, 0, .Width, .Height)
             For i As Integer = 0 To SelectStr.GetLength(0) - 1
                 If ChoiceSelectNo = i And Blink = True Then
-                    g.FillRectangle(New System.Drawing.SolidBrush(MC_RectColor), SelectStrPoint(i).X, SelectStrPoint(i).Y, SelectStrSize(i).Width, SelectStrSize(i).Height)
+                    Using RectBrush As New System.Drawing.SolidBrush(MC_RectColor)
+                        g.FillRectangle(RectBrush, SelectStrPoint(i).X, SelectStrPoint(i).Y, SelectStrSize(i).Width, SelectStrSize(i).Height)
+                    End Using
 
                 End If
                 ' The shadow is offset one pixel right and down and drawn first so the text covers
