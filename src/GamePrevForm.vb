@@ -562,10 +562,12 @@ ByRef TempArray() As String) As Integer
     ''' </summary>
     Private Sub ImageCopy(ByVal p1 As PictureBox, ByVal p2 As PictureBox)
         p2.Refresh()
+        Dim oldImg As Image = p2.Image
         p2.Image = New Bitmap(p2.Width, p2.Height)
         Dim g As Graphics = Graphics.FromImage(p2.Image)
         g.DrawImage(p1.Image, 0, 0, p2.Width, p2.Height)
         g.Dispose()
+        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
     Private Sub PLifeImgSetting()
         With ps
@@ -1189,7 +1191,7 @@ ByRef TempArray() As String) As Integer
     End Sub
     Private Sub PlayerLose()
         JudgmentResult = 2
-        If C_LifeCount > 0 Then
+        If P_LifeCount > 0 Then
             P_LifeCount -= 1
             If ps.LifeOpt = 0 Then
                 DrawLifeCount(PLifeCountPic, "×" & P_LifeCount)
@@ -1357,7 +1359,9 @@ ByRef TempArray() As String) As Integer
         Dim g As Graphics
         With MoreWndPic
             .Refresh()
+            Dim oldImg As Image = .Image
             .Image = New Bitmap(.Size.Width, .Size.Height)
+            If oldImg IsNot Nothing Then oldImg.Dispose()
             g = Graphics.FromImage(.Image)
             '背景描画
             g.DrawImage(MainForm.MC_FramePic.Image, 0, 0, .Width, .Height)
@@ -1369,8 +1373,10 @@ ByRef TempArray() As String) As Integer
             For i As Integer = 0 To 1
                 '選択四角描画
                 If MoreChoice = i And Blink = True Then
-                    g.FillRectangle(New SolidBrush(MC_RectColor), MoreStr_Point(i).X, MoreStr_Point(i).Y, _
-                                    MoreStr_Size(i).Width, MoreStr_Size(i).Height)
+                    Using rectBrush As New SolidBrush(MC_RectColor)
+                        g.FillRectangle(rectBrush, MoreStr_Point(i).X, MoreStr_Point(i).Y, _
+                                        MoreStr_Size(i).Width, MoreStr_Size(i).Height)
+                    End Using
                 End If
                 DrawShadowText(g, MoreModStr(i), md_MsgWnd.fnt, _
                     New Point(MoreStr_Point(i).X + 1, MoreStr_Point(i).Y + 1), md_MsgWnd.ShadowOpt, md_MsgWnd.ShadowColor)

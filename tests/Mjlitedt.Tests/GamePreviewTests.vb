@@ -62,6 +62,17 @@ Public Class GamePreviewTests
                              Dim result As Integer = CInt(GetPrivate(p, "JudgmentResult"))
                              Assert.Equal(If(result = 1, 2, 3), CInt(GetPrivate(p, "C_LifeCount")))
                              Assert.Equal(If(result = 2, 2, 3), CInt(GetPrivate(p, "P_LifeCount")))
+                             ' The extra round, taken with "yes" once the computer has no lives
+                             ' left: a lost throw still costs the player a life.
+                             SetPrivate(p, "C_LifeCount", 0)
+                             SetPrivate(p, "MoreFlag", True)
+                             Dim lives As Integer = CInt(GetPrivate(p, "P_LifeCount"))
+                             Do
+                                 CallPrivate(p, "MorePlaying")
+                                 CallPrivate(p, "MsgWndPic_MouseUp", p.MsgWndPic, LeftClick)
+                                 CallPrivate(p, "P_ChoicePic_MouseUp", p.PlayerChoicePic0, LeftClick)
+                             Loop Until CInt(GetPrivate(p, "JudgmentResult")) = 2
+                             Assert.Equal(lives - 1, CInt(GetPrivate(p, "P_LifeCount")))
                              ' Every way out of the preview shows a message box (the question on
                              ' closing, or "プレビュー終了"): the flag PrevExit sets lets it close
                              ' without one.
