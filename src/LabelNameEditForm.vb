@@ -20,6 +20,7 @@ Public Class LabelNameEditForm
         ' Reset on every Load, so a reused form reports False unless OK passes both checks again.
         _OkBtnClickFlag = False
         LabelNameTxt.Text = _LabelName
+        OkBtn.Enabled = (LabelNameTxt.Text <> "")
     End Sub
     Public Property LabelName() As String
         Get
