@@ -65,80 +65,83 @@ Partial Public Class MainForm
         My.Computer.FileSystem.CreateDirectory(TempFolder)
         ' Encoding.Default writes with the system ANSI code page, not UTF-8.
         Dim sw As New StreamWriter(TempFolder + "\EventScript.dat", False, Encoding.Default)
+        Try
 
-        Dim PlayerPrefix As String = ""
+            Dim PlayerPrefix As String = ""
 
-        ' Characters 0, 1 and 2 get the tag prefixes "#e_", "#n_" and "#h_". The ending and
-        ' gameover blocks are written for every character and the others only when enabled, in the
-        ' fixed order opening, event1-5, subending, ending, event6-10, gameover.
-        For i = 0 To ps.CharCount - 1
-            Select Case i
-                Case 0
-                    PlayerPrefix = "#e_"
+            ' Characters 0, 1 and 2 get the tag prefixes "#e_", "#n_" and "#h_". The ending and
+            ' gameover blocks are written for every character and the others only when enabled, in the
+            ' fixed order opening, event1-5, subending, ending, event6-10, gameover.
+            For i = 0 To ps.CharCount - 1
+                Select Case i
+                    Case 0
+                        PlayerPrefix = "#e_"
 
-                Case 1
-                    PlayerPrefix = "#n_"
+                    Case 1
+                        PlayerPrefix = "#n_"
 
-                Case 2
-                    PlayerPrefix = "#h_"
-            End Select
+                    Case 2
+                        PlayerPrefix = "#h_"
+                End Select
 
-            If ps.Opening(i) = True Then
-                WriteScriptLine(i, PlayerPrefix + "opening", ps.OpeningScript(i), sw)
-            End If
+                If ps.Opening(i) = True Then
+                    WriteScriptLine(i, PlayerPrefix + "opening", ps.OpeningScript(i), sw)
+                End If
 
-            If ps.Event1(i) <> -1 Then
-                WriteScriptLine(i, PlayerPrefix + "event1", ps.EventScript1(i), sw)
-            End If
+                If ps.Event1(i) <> -1 Then
+                    WriteScriptLine(i, PlayerPrefix + "event1", ps.EventScript1(i), sw)
+                End If
 
-            If ps.Event2(i) <> -1 Then
-                WriteScriptLine(i, PlayerPrefix + "event2", ps.EventScript2(i), sw)
-            End If
+                If ps.Event2(i) <> -1 Then
+                    WriteScriptLine(i, PlayerPrefix + "event2", ps.EventScript2(i), sw)
+                End If
 
-            If ps.Event3(i) <> -1 Then
-                WriteScriptLine(i, PlayerPrefix + "event3", ps.EventScript3(i), sw)
-            End If
+                If ps.Event3(i) <> -1 Then
+                    WriteScriptLine(i, PlayerPrefix + "event3", ps.EventScript3(i), sw)
+                End If
 
-            If ps.Event4(i) <> -1 Then
-                WriteScriptLine(i, PlayerPrefix + "event4", ps.EventScript4(i), sw)
-            End If
+                If ps.Event4(i) <> -1 Then
+                    WriteScriptLine(i, PlayerPrefix + "event4", ps.EventScript4(i), sw)
+                End If
 
-            If ps.Event5(i) <> -1 Then
-                WriteScriptLine(i, PlayerPrefix + "event5", ps.EventScript5(i), sw)
-            End If
+                If ps.Event5(i) <> -1 Then
+                    WriteScriptLine(i, PlayerPrefix + "event5", ps.EventScript5(i), sw)
+                End If
 
-            ' A sub ending needs both the extra option and this character's sub ending flag.
-            If ps.MoreOptCheck(i) = True And ps.SubEnding(i) = True Then
-                WriteScriptLine(i, PlayerPrefix + "subending", ps.SubEndingScript(i), sw)
-            End If
+                ' A sub ending needs both the extra option and this character's sub ending flag.
+                If ps.MoreOptCheck(i) = True And ps.SubEnding(i) = True Then
+                    WriteScriptLine(i, PlayerPrefix + "subending", ps.SubEndingScript(i), sw)
+                End If
 
-            WriteScriptLine(i, PlayerPrefix + "ending", ps.EndingScript(i), sw)
+                WriteScriptLine(i, PlayerPrefix + "ending", ps.EndingScript(i), sw)
 
-            If ps.Event6(i) <> -1 Then
-                WriteScriptLine(i, PlayerPrefix + "event6", ps.EventScript6(i), sw)
-            End If
+                If ps.Event6(i) <> -1 Then
+                    WriteScriptLine(i, PlayerPrefix + "event6", ps.EventScript6(i), sw)
+                End If
 
-            If ps.Event7(i) <> -1 Then
-                WriteScriptLine(i, PlayerPrefix + "event7", ps.EventScript7(i), sw)
-            End If
+                If ps.Event7(i) <> -1 Then
+                    WriteScriptLine(i, PlayerPrefix + "event7", ps.EventScript7(i), sw)
+                End If
 
-            If ps.Event8(i) <> -1 Then
-                WriteScriptLine(i, PlayerPrefix + "event8", ps.EventScript8(i), sw)
-            End If
+                If ps.Event8(i) <> -1 Then
+                    WriteScriptLine(i, PlayerPrefix + "event8", ps.EventScript8(i), sw)
+                End If
 
-            If ps.Event9(i) <> -1 Then
-                WriteScriptLine(i, PlayerPrefix + "event9", ps.EventScript9(i), sw)
-            End If
+                If ps.Event9(i) <> -1 Then
+                    WriteScriptLine(i, PlayerPrefix + "event9", ps.EventScript9(i), sw)
+                End If
 
-            If ps.Event10(i) <> -1 Then
-                WriteScriptLine(i, PlayerPrefix + "event10", ps.EventScript10(i), sw)
-            End If
+                If ps.Event10(i) <> -1 Then
+                    WriteScriptLine(i, PlayerPrefix + "event10", ps.EventScript10(i), sw)
+                End If
 
-            WriteScriptLine(i, PlayerPrefix + "gameover", ps.GameOverScript(i), sw)
-        Next i
-        ' The writer must be closed so the whole text is flushed to disk before the file is
-        ' encrypted.
-        sw.Close()
+                WriteScriptLine(i, PlayerPrefix + "gameover", ps.GameOverScript(i), sw)
+            Next i
+        Finally
+            ' The writer must be closed so the whole text is flushed to disk before the file is
+            ' encrypted.
+            sw.Close()
+        End Try
 
         Crypto.Encryption(TempFolder + "\EventScript.dat", BuildFolderPath, "EventScript.dat", CryptoKey, False)
 
