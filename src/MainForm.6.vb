@@ -579,6 +579,7 @@ Partial Public Class MainForm
                 g.DrawImage(TempCharBtnPic.Image, 0, 0, .Width, .Height)
             End If
         End With
+        g.Dispose()
         'MsgWnd上に貼り付け
         With CS_MsgWndBgPic
             .Refresh()
