@@ -72,7 +72,9 @@ Public Class MsgDraw
 
             .Refresh()
 
+            Dim OldImage As Image = .Image
             .Image = New Bitmap(.Size.Width, .Size.Height)
+            If OldImage IsNot Nothing Then OldImage.Dispose()
             Dim g As Graphics = Graphics.FromImage(.Image)
 
             Dim i As Integer
