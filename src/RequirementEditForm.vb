@@ -71,7 +71,9 @@ Public Class RequirementEditForm
             DestLabelList.Items.Add(MainForm.LabelList(CharIndex).Items(j))
         Next
 
-        DestLabelList.SelectedIndex = 0
+        If DestLabelList.Items.Count > 0 Then
+            DestLabelList.SelectedIndex = 0
+        End If
 
         '分岐条件パラメータが存在する場合は、当該メニューイベントの当該ラベルへの分岐条件設定として内容を反映する
         If _Requirement <> "" Then
