@@ -1,5 +1,5 @@
 ''' <summary>
-''' Building the game (issue 9): a build into a folder through the ビルド menu, whose files decrypt
+''' Building the game: a build into a folder through the ビルド menu, whose files decrypt
 ''' to the project's values; then EventErrorCheck's rules for routes and choices.
 ''' </summary>
 Public Class BuildTests

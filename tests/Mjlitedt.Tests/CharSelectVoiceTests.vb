@@ -1,5 +1,5 @@
 ''' <summary>
-''' The character select and voice tabs (issue 10), which the Lite start hides: a drag on the
+''' The character select and voice tabs, which the Lite start hides: a drag on the
 ''' select screen, then the rules behind it (number boxes, z order, previews, message window) and
 ''' the voice tab (set buttons joined by loops, voice lists in step with their pages).
 ''' </summary>

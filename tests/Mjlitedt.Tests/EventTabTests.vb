@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' The event tab (issue 8): an event written with labels and commands, its route and its preview,
+''' The event tab: an event written with labels and commands, its route and its preview,
 ''' through the tab's handlers; then the rules they rest on (label blocks, moving and deleting
 ''' entries, the argument forms the build reads).
 ''' </summary>

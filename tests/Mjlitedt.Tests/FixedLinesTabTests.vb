@@ -1,5 +1,5 @@
 ''' <summary>
-''' The fixed lines tab (issue 7): typed messages and the pages of the two page lists reach ps,
+''' The fixed lines tab: typed messages and the pages of the two page lists reach ps,
 ''' a saved project and the game preview; then the page rules.
 ''' </summary>
 Public Class FixedLinesTabTests

@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' The game preview (issue 6): the game screen's プレビュー button opens GamePrevForm for its
+''' The game preview: the game screen's プレビュー button opens GamePrevForm for its
 ''' character, and a round can be played there; then the rule the button rests on.
 ''' </summary>
 Public Class GamePreviewTests

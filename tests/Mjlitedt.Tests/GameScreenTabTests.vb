@@ -1,5 +1,5 @@
 ''' <summary>
-''' The game screen tab (issue 5): common design and character 1 set through their handlers, shown
+''' The game screen tab: common design and character 1 set through their handlers, shown
 ''' in the previews and written back by InterfaceSetting; then the rules the tab rests on: the
 ''' fields switched by janken mode, More and the face option, the life gauge, and the stand image
 ''' size kept while InterfaceSetting lowers its maximum.

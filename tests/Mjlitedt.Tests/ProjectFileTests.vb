@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' The project file (issue 3): save, new and open through the File menu; then the unsaved check
+''' The project file: save, new and open through the File menu; then the unsaved check
 ''' that New, Save and the close rest on.
 ''' </summary>
 Public Class ProjectFileTests

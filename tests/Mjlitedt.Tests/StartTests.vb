@@ -1,5 +1,5 @@
 ''' <summary>
-''' The start and the close (issue 2): the Lite tabs, and the settings written at close and read
+''' The start and the close: the Lite tabs, and the settings written at close and read
 ''' back at the next start; then the rules the start rests on.
 ''' </summary>
 Public Class StartTests

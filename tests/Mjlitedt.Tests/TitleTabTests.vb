@@ -1,5 +1,5 @@
 ''' <summary>
-''' The title, game over and staff roll tabs (issue 4): each tab's settings through its handlers,
+''' The title, game over and staff roll tabs: each tab's settings through its handlers,
 ''' into the preview and the project and back through a .prj; then the rules they rest on: the
 ''' drag and the number boxes kept in step, the screen size rescaling, the staff roll pages.
 ''' </summary>
