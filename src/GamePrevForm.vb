@@ -504,8 +504,7 @@ Public Class GamePrevForm
 
         'コンピューター側(CLifeCountPic)は右寄せ
         Dim tmpDeltaX As Integer = 0
-        Dim tmpIndex As Integer = p.Name.IndexOf("CLifeCountPic")
-        If tmpIndex > -1 Then
+        If p.Name.IndexOf("CLifeCountPic") > -1 Then
             LifeCountSize = TextRenderer.MeasureText(g, s, Life_Font, _
                                 New Size, TextFormatFlags.NoPrefix)
             If LifeCountSize.Width > p.Width Then

@@ -363,9 +363,7 @@ Partial Public Class MainForm
     ''' leftovers can remain if a file is still in use.
     ''' </summary>
     Private Sub Debug()
-        Dim er_flag As Boolean = DebugErrorCheck()
-
-        If er_flag = False Then
+        If DebugErrorCheck() = False Then
             Dim Debug_ps As New Diagnostics.Process
             Debug_ps.StartInfo.FileName = Path.GetTempPath() + "\Mjlite_dt_Temp\Debug\Mjlite.exe"
             Debug_ps.Start()
@@ -396,9 +394,7 @@ Partial Public Class MainForm
         If error_text = "" Then
             Return MakeDebugFolder()
         Else
-            Dim show_dr As DialogResult = MessageBox.Show(error_text + vbCrLf + vbCrLf + "デバッグを実行しますか？", "警告", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
-
-            If show_dr = DialogResult.Yes Then
+            If MessageBox.Show(error_text + vbCrLf + vbCrLf + "デバッグを実行しますか？", "警告", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = DialogResult.Yes Then
                 Return MakeDebugFolder()
             Else
                 Return True
@@ -474,9 +470,7 @@ Partial Public Class MainForm
         ' A set flag after CheckFileUpdating means the current project is unsaved, so opening goes
         ' ahead only if the user confirms.
         If IOExceptionFlag = True Then
-            Dim show_dr As DialogResult = MessageBox.Show("作業中のプロジェクトは保存されていません" + vbCrLf + "プロジェクトを開きますか？", "インフォメーション", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-
-            If show_dr = DialogResult.Yes Then
+            If MessageBox.Show("作業中のプロジェクトは保存されていません" + vbCrLf + "プロジェクトを開きますか？", "インフォメーション", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 ProjectOpen()
             End If
         Else

@@ -33,8 +33,7 @@ Partial Public Class MainForm
         CheckFileUpdating()
 
         If IOExceptionFlag = True Then
-            Dim show_dr As DialogResult = MessageFunc("作業中のプロジェクトは保存されていません" + vbCrLf + "新規作成しますか？", "インフォメーション", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If show_dr <> DialogResult.Yes Then Exit Sub
+            If MessageFunc("作業中のプロジェクトは保存されていません" + vbCrLf + "新規作成しますか？", "インフォメーション", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
         End If
 
         ProjectDataResetting()

@@ -453,8 +453,7 @@ Partial Public Class MainForm
             IOExceptionFlag = False
             CheckFileUpdating()
             If IOExceptionFlag = True Then
-                Dim dr As DialogResult = MessageBox.Show("作業中のプロジェクトは保存されていません" & vbCrLf & "終了しますか？", "インフォメーション", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-                If dr = Windows.Forms.DialogResult.Yes Then
+                If MessageBox.Show("作業中のプロジェクトは保存されていません" & vbCrLf & "終了しますか？", "インフォメーション", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                     SaveAppSetting()
                 Else
                     e.Cancel = True

@@ -13,11 +13,10 @@ Partial Public Class MainForm
 
             Const Margin As Integer = 26
 
-            Dim W, H As Integer
+            Dim W As Integer
             ' Width / 2 is a floating division, and assigning it to Integer rounds half to even: a
             ' width of 1001 gives W = 500, and 1003 gives 502.
             W = Me.Width / 2
-            H = Me.Height / 2
 
             For i As Integer = 0 To 2
                 ' Left column panels are W - 26 wide. For a 1000 px form W is 500, so the field is

@@ -177,13 +177,11 @@ Public Class MsgDraw
     Public Function CarriageReturnConv(ByVal MsgLine As String) As String
 
         Dim CR_Index As Integer
-        Dim Msgline_ As String
         Dim End_ As Boolean = False
         Do Until End_ = True
             CR_Index = MsgLine.IndexOf("<br>")
             If CR_Index > -1 Then
-                Msgline_ = MsgLine.Remove(CR_Index)
-                MsgLine = Msgline_ & vbCr & MsgLine.Substring(CR_Index + 4)
+                MsgLine = MsgLine.Remove(CR_Index) & vbCr & MsgLine.Substring(CR_Index + 4)
             Else
                 End_ = True
             End If

@@ -385,9 +385,7 @@ Public Class RequirementEditForm
 
         ' Any warning keeps the dialog open; the user must remove or change the listed labels
         ' before OK can save.
-        Dim ReturnFlag As Boolean = ReqSettingExistsCheck()
-
-        If ReturnFlag = False Then
+        If ReqSettingExistsCheck() = False Then
 
             Dim Logical As String
 
