@@ -749,11 +749,11 @@ Partial Public Class MainForm
     End Function
 
     ''' <summary>
-    ''' Sets IOExceptionFlag when the project differs from DefaultData, the project as it was last
+    ''' Sets UnsavedChangesFlag when the project differs from DefaultData, the project as it was last
     ''' started, opened or saved.
     ''' </summary>
     Private Sub CheckFileUpdating()
-        If GetProjectData() <> DefaultData Then IOExceptionFlag = True
+        If GetProjectData() <> DefaultData Then UnsavedChangesFlag = True
     End Sub
 #End Region
 

@@ -464,12 +464,12 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub 開くOToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 開くOToolStripButton.Click
-        IOExceptionFlag = False
+        UnsavedChangesFlag = False
         CheckFileUpdating()
 
         ' A set flag after CheckFileUpdating means the current project is unsaved, so opening goes
         ' ahead only if the user confirms.
-        If IOExceptionFlag = True Then
+        If UnsavedChangesFlag = True Then
             If MessageBox.Show("作業中のプロジェクトは保存されていません" + vbCrLf + "プロジェクトを開きますか？", "インフォメーション", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 ProjectOpen()
             End If

@@ -29,10 +29,10 @@ Partial Public Class MainForm
     ''' Starts a fresh project with no file, asking first when the current one is unsaved.
     ''' </summary>
     Private Sub NewCreate()
-        IOExceptionFlag = False
+        UnsavedChangesFlag = False
         CheckFileUpdating()
 
-        If IOExceptionFlag = True Then
+        If UnsavedChangesFlag = True Then
             If MessageFunc("作業中のプロジェクトは保存されていません" + vbCrLf + "新規作成しますか？", "インフォメーション", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
         End If
 

@@ -9,7 +9,7 @@ Partial Public Class MainForm
     Private MeStartingFlag As Boolean
     Private DefaultData As String
     Public CopyErrorFlag As Boolean
-    Private IOExceptionFlag As Boolean
+    Private UnsavedChangesFlag As Boolean
     Private CryptoKey As String
 
     Private md_CS_MsgWnd As MsgDraw, md_MC_MsgWnd As MsgDraw
@@ -450,9 +450,9 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub MainForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If MeStartingFlag = True Then
-            IOExceptionFlag = False
+            UnsavedChangesFlag = False
             CheckFileUpdating()
-            If IOExceptionFlag = True Then
+            If UnsavedChangesFlag = True Then
                 If MessageBox.Show("作業中のプロジェクトは保存されていません" & vbCrLf & "終了しますか？", "インフォメーション", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                     SaveAppSetting()
                 Else

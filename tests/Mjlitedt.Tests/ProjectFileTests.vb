@@ -8,9 +8,9 @@ Public Class ProjectFileTests
 
     '未保存かどうか(CheckFileUpdatingの答え)
     Private Shared Function Unsaved(ByVal f As MainForm) As Boolean
-        f.GetType().GetField("IOExceptionFlag", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, False)
+        f.GetType().GetField("UnsavedChangesFlag", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, False)
         CallPrivate(f, "CheckFileUpdating")
-        Return CBool(GetPrivate(f, "IOExceptionFlag"))
+        Return CBool(GetPrivate(f, "UnsavedChangesFlag"))
     End Function
 
     '新規作成の確認に答え、聞かれた回数を数える
