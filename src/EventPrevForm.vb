@@ -391,10 +391,10 @@ Public Class EventPrevForm
     ''' Position must be 0 to 2.
     ''' </summary>
     Private Sub DrawStandPic(ByVal FilePath As String)
-        Dim CommentIndex As Integer = FilePath.LastIndexOf(",")
-        Dim StandPos As Integer = CType(FilePath.Substring(CommentIndex + 1), Integer)
-        FilePath = FilePath.Remove(CommentIndex)
-        If CommentIndex > -1 Then
+        Dim CommaIndex As Integer = FilePath.LastIndexOf(",")
+        Dim StandPos As Integer = CType(FilePath.Substring(CommaIndex + 1), Integer)
+        FilePath = FilePath.Remove(CommaIndex)
+        If CommaIndex > -1 Then
             ' Only a stand that was not showing is raised; replacing the image of a stand already
             ' shown keeps its layer.
             If StandPicFlag(StandPos) = False Then

@@ -98,22 +98,22 @@ Public Class MsgDraw
                 ' Adds two extra pixels of spacing below each line.
                 Size.Height = Size.Height + 2
                 If Size.Width > FrameSize.Width Then
-                    Dim WordSize As Integer
+                    Dim LastCharIndex As Integer
                     Dim StrBuf As String
-                    Dim SizeSold As Size
+                    Dim StrBufSize As Size
                     ' A line too wide for the frame is cut one character at a time from the end
                     ' until it fits. The rest carries over to the next line.
                     Do Until (Size.Width <= FrameSize.Width)
                         StrBuf = MsgStr(i)
-                        SizeSold = Size
-                        WordSize = StrBuf.Length - 1
-                        Do Until SizeSold.Width <= FrameSize.Width Or cancel = True
+                        StrBufSize = Size
+                        LastCharIndex = StrBuf.Length - 1
+                        Do Until StrBufSize.Width <= FrameSize.Width Or cancel = True
                             ' If not even one character fits, only an ellipsis is drawn and
                             ' drawing stops.
-                            If WordSize > 0 Then
-                                StrBuf = StrBuf.Remove(WordSize)
-                                SizeSold = TextRenderer.MeasureText(g, StrBuf, fnt, Nothing, TextFormatFlags.NoPrefix)
-                                WordSize = StrBuf.Length - 1
+                            If LastCharIndex > 0 Then
+                                StrBuf = StrBuf.Remove(LastCharIndex)
+                                StrBufSize = TextRenderer.MeasureText(g, StrBuf, fnt, Nothing, TextFormatFlags.NoPrefix)
+                                LastCharIndex = StrBuf.Length - 1
                             Else
                                 StrBuf = "…"
                                 cancel = True
@@ -122,15 +122,15 @@ Public Class MsgDraw
                         If cancel = False Then
                             ' If text is left over and there is no room for two more line heights,
                             ' the line loses its last character and ends with an ellipsis.
-                            If MsgStr(i).Substring(WordSize + 1).Length > 0 And (DrawPoint.Y + (Size.Height * 2)) > FrameSize.Height + MW_Margin Then
-                                StrBuf = StrBuf.Remove(WordSize) & "…"
+                            If MsgStr(i).Substring(LastCharIndex + 1).Length > 0 And (DrawPoint.Y + (Size.Height * 2)) > FrameSize.Height + MW_Margin Then
+                                StrBuf = StrBuf.Remove(LastCharIndex) & "…"
                                 cancel = True
                             End If
                         End If
                         DrawShadowText(g, StrBuf, fnt, New Point(DrawPoint.X + 1, DrawPoint.Y + 1))
                         TextRenderer.DrawText(g, StrBuf, fnt, DrawPoint, FontColor, TextFormatFlags.NoPrefix)
                         If cancel = False Then
-                            MsgStr(i) = MsgStr(i).Substring(WordSize + 1)
+                            MsgStr(i) = MsgStr(i).Substring(LastCharIndex + 1)
                             Size = TextRenderer.MeasureText(g, MsgStr(i), fnt, Nothing, TextFormatFlags.NoPrefix)
                             Size.Height = Size.Height + 2
                             DrawPoint.Y = DrawPoint.Y + Size.Height

@@ -78,7 +78,7 @@ Public Class RequirementEditForm
         '分岐条件パラメータが存在する場合は、当該メニューイベントの当該ラベルへの分岐条件設定として内容を反映する
         If _Requirement <> "" Then
 
-            Dim Exists As Boolean = False
+            Dim ExitFlag As Boolean = False
             Dim i_ As Integer
 
             'And / Or処理
@@ -90,14 +90,14 @@ Public Class RequirementEditForm
                 ' leaves "イベント2\B". From here _Requirement no longer holds the original string;
                 ' OkBtn_Click rebuilds it.
                 _Requirement = _Requirement.Substring(i_ + 5)
-                Do Until Exists = True
+                Do Until ExitFlag = True
                     i_ = _Requirement.IndexOf(" And ")
                     If i_ > -1 Then
                         RequirementCmb.Items.Add(_Requirement.Remove(i_))
                         _Requirement = _Requirement.Substring(i_ + 5)
                     Else
                         RequirementCmb.Items.Add(_Requirement)
-                        Exists = True
+                        ExitFlag = True
                     End If
                 Loop
             Else
@@ -107,14 +107,14 @@ Public Class RequirementEditForm
                     RequirementCmb.Items.Add(_Requirement.Remove(i_))
                     ' 4 is the length of " Or ".
                     _Requirement = _Requirement.Substring(i_ + 4)
-                    Do Until Exists = True
+                    Do Until ExitFlag = True
                         i_ = _Requirement.IndexOf(" Or ")
                         If i_ > -1 Then
                             RequirementCmb.Items.Add(_Requirement.Remove(i_))
                             _Requirement = _Requirement.Substring(i_ + 4)
                         Else
                             RequirementCmb.Items.Add(_Requirement)
-                            Exists = True
+                            ExitFlag = True
                         End If
                     Loop
                 Else
@@ -150,8 +150,8 @@ Public Class RequirementEditForm
         Dim ReqLabelName As String
         Dim ReqScript As String
         Dim i, j As Integer
-        Dim FindFlag As Boolean
-        Dim FindFlag2 As Boolean
+        Dim ExitFlag As Boolean
+        Dim LabelFound As Boolean
         Dim tmp As String
 
         'Requirementに設定されたイベントまたはラベル名が削除されている場合、そのイベント＆ラベルを抽出する
@@ -200,9 +200,9 @@ Public Class RequirementEditForm
             End Select
 
             'スクリプト内容から含まれるラベル名を抽出
-            FindFlag = False
-            FindFlag2 = False
-            Do Until FindFlag = True
+            ExitFlag = False
+            LabelFound = False
+            Do Until ExitFlag = True
                 ' Labels are found only in text before a "$$", and only where that piece begins
                 ' with "<label ". The 7 characters of "<label " and the last character are
                 ' stripped, so "<label A>$$" yields "A". Text after the final "$$" is never
@@ -215,16 +215,16 @@ Public Class RequirementEditForm
                         tmp = tmp.Substring(7)
                         tmp = tmp.Remove(tmp.Length - 1)
                         If tmp = ReqLabelName Then
-                            FindFlag2 = True
-                            FindFlag = True
+                            LabelFound = True
+                            ExitFlag = True
                         End If
                     End If
                 Else
-                    FindFlag = True
+                    ExitFlag = True
                 End If
             Loop
 
-            If FindFlag2 = False Then
+            If LabelFound = False Then
                 MessageStr = MessageStr & CType(RequirementCmb.Items(index), String) & ", "
                 Exists = True
             End If
