@@ -36,7 +36,6 @@ Public Class EventPrevForm
     Dim BlinkCount As Short
     Dim Blink As Boolean
     Dim MC_RectColor As Color
-    Dim SelectRectImage As Image
     '//*** メンバー変数宣言ここまで ***//
     Public Sub New(ByVal _CharIndex As Short, ByVal _ExeLabelName As String, ByVal _ps As ProjectSetting)
         ' この呼び出しは、Windows フォーム デザイナで必要です。
@@ -545,8 +544,7 @@ Public Class EventPrevForm
             .Refresh()
             Dim OldImage As Image = .Image
             .Image = New Bitmap(.Size.Width, .Size.Height)
-            If OldImage IsNot Nothing AndAlso OldImage Is SelectRectImage Then OldImage.Dispose()
-            SelectRectImage = .Image
+            If OldImage IsNot Nothing Then OldImage.Dispose()
             Dim g As Graphics = Graphics.FromImage(.Image)
             ' Each redraw starts from the frame image, which erases the previous highlight.
             g.DrawImage(MainForm.MC_FramePic.Image, 0, 0, .Width, .Height)
